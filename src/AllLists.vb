@@ -1,0 +1,4 @@
+Partial Class AllLists
+    Partial Class FamilyGroupsDataTable
+    End Class
+End Class
