@@ -3,10 +3,10 @@ Imports Npgsql
 Module UsefulModule
 
     Public Function PostgreConnection() As String
-        Dim ConStr As String = "Server=pg3.sweb.ru;Port=5432;"
+        Dim ConStr As String = "Server=" & My.MySettings.Default.DBServer & ";Port=5432;"
         ConStr &= "Database=curricula_db;"
         ConStr &= "User ID=curricula_user;"
-        ConStr &= "Password=YOUR_PASSWORD;"
+        ConStr &= "Password=" & My.MySettings.Default.DBPassword & ";"
         Return ConStr
     End Function
 
