@@ -175,7 +175,7 @@ Partial Public Class CurriculaForm
             Dim CF As Integer() = {}
             ' DefaultCur must be filled here, before the Select calls below read it.
             CurDataSet.DefaultCur.SetMe() 'Заполняем таблицу с учебным планом по-умолчанию, чтобы ей пользоваться
-            For Each Str In SE
+            For Each Str As String In SE
                 ' Column names have the form CG_<code>, so stripping the prefix gives the group
                 ' code.
                 Dim CG As Integer = Val(Replace(Str, "CG_", ""))
@@ -229,7 +229,7 @@ Partial Public Class CurriculaForm
         'Цель - Выдаёт список колонок - классов, где нет нагрузки, и таких, которые требуется заполнить по умолчанию
         Dim LN As String() = (From X In CURDataTable.Columns Where InStr(CType(X, DataColumn).ColumnName, "CG_") > 0 Select CType(X, DataColumn).ColumnName).ToArray
         Dim R1 As String() = {}
-        For Each Str In LN
+        For Each Str As String In LN
             Dim CG As Integer = Val(Replace(Str, "CG_", ""))
             If CurDataSet.SchoolGroups.FindByCG(CG).TOG = 1 Then 'Если вкладка открыта (отображается учебный план для данного класса)
                 Dim NeedToBeFilled As Boolean = True

@@ -45,7 +45,7 @@ Module UsefulModule
                 Connection.Open()
                 ' Statements run one at a time without a transaction. After a failure the earlier
                 ' ones stay applied and the rest are skipped.
-                For Each SQL In SQLT
+                For Each SQL As String In SQLT
                     Using Command As New NpgsqlCommand(SQL, Connection)
                         Command.ExecuteNonQuery()
                     End Using
@@ -76,7 +76,7 @@ Module UsefulModule
         Try
             Connection.Open()
             Dim Res() As Integer = {}
-            For Each SQL In Q
+            For Each SQL As String In Q
                 Using Command As New NpgsqlCommand(SQL, Connection)
                     Res = Res.Append(CInt(Command.ExecuteScalar)).ToArray
                 End Using
