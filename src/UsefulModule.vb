@@ -207,7 +207,7 @@ Module UsefulModule
             Dim retval = aGroupName(0)
             For n = 1 To UBound(aGroupName)
                 If aValNum(n) = aValNum(n - 1) Then
-                    retval &= Trim(Replace(aGroupName(n), aValNum(n).ToString, ""))
+                    retval &= Trim(Replace(aGroupName(n), aValNum(n).ToString, "", 1, 1))
                 Else
                     retval &= "," & aGroupName(n)
                 End If

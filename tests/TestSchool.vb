@@ -11,6 +11,13 @@ Public Module TestSchool
         Return "Server=" & s.DBServer & ";Port=5432;Database=curricula_db;User ID=curricula_user;Password=" & s.DBPassword
     End Function
 
+    ''' <summary>The program's settings.</summary>
+    Friend ReadOnly Property Settings As Global.AssistantPro.My.MySettings
+        Get
+            Return Global.AssistantPro.My.MySettings.Default
+        End Get
+    End Property
+
     Public Sub Exec(ParamArray SQL() As String)
         Using Connection As New NpgsqlConnection(ConnectionString())
             Connection.Open()
@@ -35,7 +42,7 @@ Public Module TestSchool
         Exec("TRUNCATE users, usercomps, shoolparts, tarif1, schoolgroups, schoolgroupnos, klruk, familieskey, families, familytimesheet, " &
              "family_h, family_ct1, family_nc, default_cur, extra_subjects, notificationbottom RESTART IDENTITY;",
              "DELETE FROM schools WHERE cs <> 1;", "UPDATE schools SET showcids = 0;")
-        With Global.AssistantPro.My.MySettings.Default
+        With Settings
             .CodeSchool = 1
             .DayOn = #9/1/2024#
             .FilterSP = 0
