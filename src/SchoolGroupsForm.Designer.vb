@@ -28,7 +28,7 @@ Partial Class SchoolGroupsForm
         Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
-        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView3 = New AssistantPro.BoundDataGridView()
         Me.CGDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.P = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CY = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -161,6 +161,7 @@ Partial Class SchoolGroupsForm
         '
         'TOGDataGridViewTextBoxColumn
         '
+        Me.TOGDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.TOGDataGridViewTextBoxColumn.DataPropertyName = "TOG"
         Me.TOGDataGridViewTextBoxColumn.DataSource = Me.InterfaceFlagBindingSource
         Me.TOGDataGridViewTextBoxColumn.DisplayMember = "ValueText"
@@ -183,6 +184,7 @@ Partial Class SchoolGroupsForm
         '
         'CSPDataGridViewTextBoxColumn1
         '
+        Me.CSPDataGridViewTextBoxColumn1.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CSPDataGridViewTextBoxColumn1.DataPropertyName = "CSP"
         Me.CSPDataGridViewTextBoxColumn1.DataSource = Me.SPForSGBindingSource
         Me.CSPDataGridViewTextBoxColumn1.DisplayMember = "ShortName"
@@ -233,6 +235,7 @@ Partial Class SchoolGroupsForm
         '
         'CT1
         '
+        Me.CT1.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CT1.DataPropertyName = "CT1"
         Me.CT1.DataSource = Me.ListOfTeachersBindingSource
         Me.CT1.DisplayMember = "FIO"
@@ -339,7 +342,7 @@ Partial Class SchoolGroupsForm
     Friend WithEvents InterfaceFlag1BindingSource As Global.System.Windows.Forms.BindingSource
     Friend WithEvents ListOfTeachersBindingSource As Global.System.Windows.Forms.BindingSource
     Friend WithEvents Button1 As Global.System.Windows.Forms.Button
-    Friend WithEvents DataGridView3 As Global.System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView3 As AssistantPro.BoundDataGridView
     Friend WithEvents CGDataGridViewTextBoxColumn As Global.System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents P As Global.System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CY As Global.System.Windows.Forms.DataGridViewTextBoxColumn

@@ -110,6 +110,8 @@ Public Class SchoolGroupsForm
         PaintSP()
     End Sub
     Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+        ' The list's binding selects its first item before Load; that must not overwrite the kept type.
+        If NotSetYet Then Exit Sub
         My.MySettings.Default.FilterTOG = CInt(ComboBox1.SelectedValue)
         SetTOGDefaultValue()
         SetSchoolGroupsFilter()

@@ -24,7 +24,7 @@ Partial Class SchoolPartsForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New AssistantPro.BoundDataGridView()
         Me.CSPDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.FullNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ShortNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -210,7 +210,7 @@ Partial Class SchoolPartsForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As AssistantPro.BoundDataGridView
     Friend WithEvents SchoolPartsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents CurDataSet As AssistantPro.CurDataSet
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel

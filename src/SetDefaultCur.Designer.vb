@@ -172,6 +172,7 @@ Partial Class SetDefaultCur
         '
         'CPDataGridViewTextBoxColumn
         '
+        Me.CPDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CPDataGridViewTextBoxColumn.DataPropertyName = "CP"
         Me.CPDataGridViewTextBoxColumn.DataSource = Me.SubjectsBindingSource
         Me.CPDataGridViewTextBoxColumn.DisplayMember = "SubjectName"
@@ -195,6 +196,7 @@ Partial Class SetDefaultCur
         '
         'PR1
         '
+        Me.PR1.CellTemplate = New AssistantPro.ComboValueCell()
         Me.PR1.DataPropertyName = "PR1"
         Me.PR1.DataSource = Me.PR1SubjectBindingSource
         Me.PR1.DisplayMember = "PR1Name"
@@ -218,6 +220,7 @@ Partial Class SetDefaultCur
         '
         'PR5
         '
+        Me.PR5.CellTemplate = New AssistantPro.ComboValueCell()
         Me.PR5.DataPropertyName = "PR5"
         Me.PR5.DataSource = Me.PR5SubjectBindingSource
         Me.PR5.DisplayMember = "PR5Name"
@@ -236,6 +239,7 @@ Partial Class SetDefaultCur
         '
         'PR10
         '
+        Me.PR10.CellTemplate = New AssistantPro.ComboValueCell()
         Me.PR10.DataPropertyName = "PR10"
         Me.PR10.DataSource = Me.PR10SubjectBindingSource
         Me.PR10.DisplayMember = "PR10Name"

@@ -134,7 +134,9 @@ Public Class SetDefaultCur
         ' Only a positive code counts as a chosen subject.
         If SearchWindow.SelectedCP > 0 Then
 
+            ' A subject made in the dialog joins the list, so its name shows in the subject column.
             If SearchWindow.IsNewSubject = True Then
+                Me.AllLists.Subjects.SetMe()
             End If
 
             If IsNothing(Me.CurDataSet.DefaultCur.FindByCP(SearchWindow.SelectedCP)) Then
