@@ -1,12 +1,12 @@
 Imports System.ComponentModel
 
 ''' <summary>
-''' A DataGridView bound through a BindingSource whose new row works under Mono as it does in the
-''' framework. Mono's grid, when the new row is entered, asks the list for a new item twice (the
-''' first is committed empty, or refused by a column that takes no nulls), and when a new item is
-''' committed it adds an empty unbound row for it. Here the new item is added once and the grid
-''' moves onto it; the empty row is dropped; a row that can't be committed when the user leaves it
-''' goes to DataError. Elsewhere it is the plain DataGridView.
+''' A DataGridView that works under Mono as it does in the framework; elsewhere it is the plain
+''' DataGridView. Mono's own grid raises no RowHeaderMouseClick. Bound through a BindingSource, when
+''' its new row is entered it asks the list for a new item twice and commits the first one empty (or
+''' fails on a column that takes no nulls), and it gives each committed new item an extra empty row.
+''' Here the item is added once and the grid moves onto it; a new row left untouched is dropped; the
+''' extra row is removed; a row that can't be committed when the user leaves it goes to DataError.
 ''' </summary>
 Public Class BoundDataGridView
     Inherits DataGridView
@@ -14,10 +14,20 @@ Public Class BoundDataGridView
     Private Shared ReadOnly OnMono As Boolean = Not IsNothing(Type.GetType("Mono.Runtime"))
     Private WithEvents Source As BindingSource
     Private Adding As Boolean
+    ' The item added for the new row until it is committed, and whether the user has put a value in it.
+    Private Pending As DataRowView
+    Private Touched As Boolean
 
     Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
         Source = TryCast(DataSource, BindingSource)
         MyBase.OnDataSourceChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        If Not OnMono Then Exit Sub
+        Dim Hit As HitTestInfo = HitTest(e.X, e.Y)
+        If Hit.Type = DataGridViewHitTestType.RowHeader Then OnRowHeaderMouseClick(New DataGridViewCellMouseEventArgs(-1, Hit.RowIndex, e.X, e.Y, e))
     End Sub
 
     Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
@@ -27,13 +37,38 @@ Public Class BoundDataGridView
         End If
         Dim Col As Integer = CurrentCell.ColumnIndex
         Adding = True
-        Source.AddNew()
+        Dim Item As DataRowView = Source.AddNew()
         Adding = False
         CurrentCell = Rows(Rows.Count - 2).Cells(Col)
+        Pending = Item
+        Touched = False
+    End Sub
+
+    Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+        If Not IsNothing(Pending) Then Touched = True
+        MyBase.OnCellValueChanged(e)
+    End Sub
+
+    ''' <summary>
+    ''' A new row the user left without putting anything in it is dropped, as the framework does,
+    ''' instead of being committed empty.
+    ''' </summary>
+    Private Sub DropUntouched()
+        Dim P As DataRowView = Pending
+        Pending = Nothing
+        If IsNothing(P) OrElse Touched OrElse IsCurrentCellInEditMode OrElse Not P.IsNew Then Exit Sub
+        MyBase.SetCurrentCellAddressCore(-1, -1, True, False, False)
+        P.CancelEdit()
+    End Sub
+
+    Protected Overrides Sub OnLeave(e As EventArgs)
+        If OnMono Then DropUntouched()
+        MyBase.OnLeave(e)
     End Sub
 
     Private Sub Source_ListChanged(sender As Object, e As ListChangedEventArgs) Handles Source.ListChanged
         If Not OnMono Or Adding Or e.ListChangedType <> ListChangedType.ItemAdded Then Exit Sub
+        Pending = Nothing
         For Each R As DataGridViewRow In Rows.Cast(Of DataGridViewRow).Where(Function(X) Not X.IsNewRow AndAlso IsNothing(X.DataBoundItem)).ToArray
             Rows.Remove(R)
         Next
@@ -41,6 +76,12 @@ Public Class BoundDataGridView
 
     Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean,
                                                            validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+        ' The new item's row is the last before the new row.
+        If OnMono AndAlso Not IsNothing(Pending) AndAlso rowIndex <> Rows.Count - 2 Then
+            Dim Before As Integer = Rows.Count
+            DropUntouched()
+            If Rows.Count < Before And rowIndex > Before - 2 Then rowIndex -= 1
+        End If
         Try
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         Catch ex As Exception When OnMono

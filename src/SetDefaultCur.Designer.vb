@@ -41,7 +41,7 @@ Partial Class SetDefaultCur
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New AssistantPro.BoundDataGridView()
         Me.CPDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.SubjectsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.AllLists = New AssistantPro.AllLists()
@@ -565,7 +565,7 @@ Partial Class SetDefaultCur
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As AssistantPro.BoundDataGridView
     Friend WithEvents DefaultCurBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents CurDataSet As AssistantPro.CurDataSet
     Friend WithEvents SubjectsBindingSource As System.Windows.Forms.BindingSource

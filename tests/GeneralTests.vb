@@ -28,13 +28,19 @@ Public Class GeneralTests
     End Sub
 
     ''' <summary>
-    ''' A mouse click on a cell (Column -1 is the row header), raised as the grid raises it.
+    ''' A left click in a cell (Column Nothing: in the row header), as the grid gets it from the mouse.
     ''' </summary>
     Private Shared Sub Click(G As DataGridView, Row As Integer, Optional Column As String = Nothing)
-        Dim Col As Integer = If(Column Is Nothing, -1, G.Columns(Column).Index)
-        Dim E As New DataGridViewCellMouseEventArgs(Col, Row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-        Dim Name As String = If(Column Is Nothing, "OnRowHeaderMouseClick", "OnCellMouseClick")
-        GetType(DataGridView).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(G, {E})
+        Dim R As Rectangle = G.GetRowDisplayRectangle(Row, False)
+        Dim X As Integer = G.RowHeadersWidth \ 2
+        If Column IsNot Nothing Then
+            Dim C As Rectangle = G.GetCellDisplayRectangle(G.Columns(Column).Index, Row, False)
+            X = C.X + C.Width \ 2
+        End If
+        Dim E As New MouseEventArgs(MouseButtons.Left, 1, X, R.Y + R.Height \ 2, 0)
+        For Each Name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(G, {E})
+        Next
     End Sub
 
     Private Shared Function RowOf(G As DataGridView, Column As String, Value As Object) As Integer
@@ -49,6 +55,9 @@ Public Class GeneralTests
             F.InitMe() : F.Show()
             Dim G = F.DataGridView1
             TypeIn(G, 0, "ShortNameDataGridViewTextBoxColumn", "Нач.шк.")
+            Click(G, G.NewRowIndex, "FullNameDataGridViewTextBoxColumn")
+            Click(G, 0, "FullNameDataGridViewTextBoxColumn")
+            Assert.Equal(2, G.Rows.Count)
             TypeIn(G, G.NewRowIndex, "FullNameDataGridViewTextBoxColumn", "Основная школа")
             TypeIn(G, RowOf(G, "FullNameDataGridViewTextBoxColumn", "Основная школа"), "ShortNameDataGridViewTextBoxColumn", "Основная ш.")
             F.Button2.PerformClick()
