@@ -121,8 +121,9 @@ Public Class MenueForm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
-        ' StartForm is closed too, since closing only this menu would leave it open.
-        StartForm.Close()
+        ' The program ends: closing only this menu would leave StartForm open, and under Mono
+        ' StartForm.Close() called from inside this modal menu left the program running.
+        Application.Exit()
     End Sub
 
     ''' <summary>
@@ -182,8 +183,13 @@ Public Class MenueForm
             agM.InitMe()
             agM.ShowDialog()
         ElseIf e.Node.Name = "MyVideo" Then
-            ' On .NET Framework this opens the link in the default browser.
-            Process.Start("https://video.example/instruction")
+            ' Opens the link in the default browser; where none can be started (no browser, or
+            ' no xdg-open under Mono) Process.Start throws, so the link is shown instead.
+            Try
+                Process.Start("https://video.example/instruction")
+            Catch ex As Exception
+                MsgBox("Не удалось открыть ссылку https://video.example/instruction" & Chr(10) & ex.Message, MsgBoxStyle.Exclamation, My.MySettings.Default.ProjectNick)
+            End Try
         End If
     End Sub
 End Class

@@ -78,7 +78,7 @@ Partial Class RegisterForm2025
         Me.TableLayoutPanel1.Controls.Add(Me.DataGridView3, 7, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Button1, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Button2, 2, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.Button3, 6, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Button3, 7, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.SC_TB, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.SchoolName_TB, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.CS_TB1, 2, 1)
@@ -226,8 +226,8 @@ Partial Class RegisterForm2025
         '
         'FKAllSchoolsAllUsersBindingSource
         '
-        Me.FKAllSchoolsAllUsersBindingSource.DataMember = "FK_AllSchools_AllUsers"
-        Me.FKAllSchoolsAllUsersBindingSource.DataSource = Me.AllSchoolsBindingSource
+        Me.FKAllSchoolsAllUsersBindingSource.DataMember = "AllUsers"
+        Me.FKAllSchoolsAllUsersBindingSource.DataSource = Me.UserReg
         '
         'DataGridView3
         '
@@ -274,8 +274,8 @@ Partial Class RegisterForm2025
         '
         'FKAllUsersUserCompsBindingSource
         '
-        Me.FKAllUsersUserCompsBindingSource.DataMember = "FK_AllUsers_UserComps"
-        Me.FKAllUsersUserCompsBindingSource.DataSource = Me.FKAllSchoolsAllUsersBindingSource
+        Me.FKAllUsersUserCompsBindingSource.DataMember = "UserComps"
+        Me.FKAllUsersUserCompsBindingSource.DataSource = Me.UserReg
         '
         'Button1
         '

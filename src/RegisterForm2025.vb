@@ -162,4 +162,17 @@ Public Class RegisterForm2025
 
     End Sub
 
+    ' The users grid follows the selected school, and the computers grid the selected user, through
+    ' filters: under Mono a BindingSource can't take a relation of another BindingSource as its
+    ' DataMember (the designer's FK_AllSchools_AllUsers / FK_AllUsers_UserComps links were dropped).
+    Private Sub AllSchoolsBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles AllSchoolsBindingSource.CurrentChanged
+        Dim R As DataRowView = AllSchoolsBindingSource.Current
+        FKAllSchoolsAllUsersBindingSource.Filter = "CS =" & If(R Is Nothing, -1, R("CS"))
+    End Sub
+
+    Private Sub FKAllSchoolsAllUsersBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles FKAllSchoolsAllUsersBindingSource.CurrentChanged
+        Dim R As DataRowView = FKAllSchoolsAllUsersBindingSource.Current
+        FKAllUsersUserCompsBindingSource.Filter = "UID =" & If(R Is Nothing, -1, R("UID"))
+    End Sub
+
 End Class
