@@ -470,13 +470,13 @@ Partial Public Class CurriculaForm
     ''' The two highlight modes exclude each other. Clicking either button always clears the other
     ''' flag.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ShowNoStudentTimeSheet = False
         ShowNoTeacherTimesheet = Not ShowNoTeacherTimesheet
         ShowTeachers()
         SetButton4Text()
     End Sub
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ShowNoStudentTimeSheet = Not ShowNoStudentTimeSheet
         ShowNoTeacherTimesheet = False
         ShowStudents()

@@ -191,7 +191,7 @@ Partial Public Class CurriculaForm
 
     End Sub
 
-    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         Me.Close()
     End Sub
 
@@ -200,7 +200,7 @@ Partial Public Class CurriculaForm
     End Sub
 
 
-    Private Sub ForChoosenHoursToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ForChoosenHoursToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForChoosenHoursToolStripMenuItem.Click
         Try
             CallTeachersForHours()
         Catch ex As Exception
@@ -209,14 +209,14 @@ Partial Public Class CurriculaForm
             MsgBox(CurText, vbInformation, My.MySettings.Default.ProjectNick)
         End Try
     End Sub
-    Private Sub SetDefaultCurricula_Click(sender As Object, e As EventArgs)
+    Private Sub SetDefaultCurricula_Click(sender As Object, e As EventArgs) Handles SetDefaultCurricula.Click
         SetDefaultCurriculaSub()
     End Sub
 
-    Private Sub ForChoosenSubjectsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ForChoosenSubjectsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForChoosenSubjectsToolStripMenuItem.Click
         CallAFewSubjects()
     End Sub
-    Private Sub ThroughTheYearToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ThroughTheYearToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThroughTheYearToolStripMenuItem.Click
         AllSubjectsShow()
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class CurriculaForm
         NewPrintCurricula.ShowDialog()
     End Sub
 
-    Private Sub MetaGroupsMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MetaGroupsMenuItem_Click(sender As Object, e As EventArgs) Handles MetaGroupsMenuItem.Click
         DealWithMeta()
         ' The same repaint choice is used after teacher assignment, so the grid stays in its
         ' current view.
@@ -259,13 +259,13 @@ Partial Public Class CurriculaForm
     End Sub
 
 
-    Private Sub StudentsMIToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub StudentsMIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StudentsMIToolStripMenuItem.Click
         ' Students are shown after the number dialog so the grid reflects the saved counts.
         CallNumberOfStudents()
         ShowStudents()
     End Sub
 
-    Private Sub TeachersMIToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TeachersMIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TeachersMIToolStripMenuItem.Click
         Dim CPSA() As Integer = ChoosenSubjectsCP()
         Dim CurSelectedHoursCount As Integer = 0
         For Each cell As DataGridViewCell In CurriculaDataGridView.SelectedCells
@@ -310,29 +310,29 @@ Partial Public Class CurriculaForm
         End If
     End Sub
 
-    Private Sub CurriculaInputToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CurriculaInputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurriculaInputToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub TimeSheetInputToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TimeSheetInputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TimeSheetInputToolStripMenuItem.Click
         Process.Start("https://video.example/tutorial-timesheet-input")
     End Sub
-    Private Sub SplittingSchoolGroupToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SplittingSchoolGroupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SplittingSchoolGroupToolStripMenuItem.Click
         Process.Start("https://video.example/tutorial-splitting-groups")
     End Sub
-    Private Sub MethaComplexToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MethaComplexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MethaComplexToolStripMenuItem.Click
         Process.Start("https://video.example/tutorial-meta-groups")
     End Sub
 
-    Private Sub HoursPerWeekToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HoursPerWeekToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HoursPerWeekToolStripMenuItem.Click
         ' CallFlag selects the mode: 1 for hours per week, 2 for teachers, 3 for number of
         ' students.
         CallChangeThroughTheYear(1)
     End Sub
-    Private Sub TeachersToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TeachersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TeachersToolStripMenuItem.Click
         CallChangeThroughTheYear(2)
     End Sub
-    Private Sub NumberOfStudentsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub NumberOfStudentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NumberOfStudentsToolStripMenuItem.Click
         CallChangeThroughTheYear(3)
     End Sub
 
@@ -384,7 +384,7 @@ Partial Public Class CurriculaForm
     ''' This repeats CallChangeThroughTheYear(1) line for line, so keep the two in step when
     ''' changing either.
     ''' </summary>
-    Private Sub ChangeCurThroughTheYearToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ChangeCurThroughTheYearToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeCurThroughTheYearToolStripMenuItem.Click
         If ComboBox1.SelectedValue = 0 Then
             Dim CurText As String = "Форму для внесения изменений в течение учебного года можно открыть в режимах:"
             CurText &= vbLf & vbLf & "   'Только классы'"
