@@ -73,21 +73,23 @@ Public Class ChangeThroughTheYearForm
         With DataGridView1.Columns("GroupName")
             .HeaderText = "Класс"
             .ReadOnly = True
-            .Width = 150
+            .Width = 120
+            .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         End With
         With DataGridView1.Columns("Subject")
             .HeaderText = "Предмет"
             .ReadOnly = True
-            .Width = 450
+            .Width = 300
+            .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         End With
         With DataGridView1.Columns("HNow")
             .HeaderText = "Часов в неделю на дату"
             .ReadOnly = True
-            .Width = 160
+            .Width = 150
         End With
         With DataGridView1.Columns("HNew")
             .HeaderText = "Новое количество часов"
-            .Width = 160
+            .Width = 150
         End With
     End Sub
 
