@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports AssistantPro
 
 ''' <summary>
@@ -238,8 +239,11 @@ Public Class PupilsTests
             Dim F As New NumberOfStudentsForm
             F.InitMe()
             F.Show()
-            Global.AssistantPro.My.MySettings.Default.FilterCP = 6
-            F.SetCurrentDGV()
+            ' A click on "6 классы" in the filter panel.
+            Dim G As DataGridView = F.FilterControl1.DataGridView2
+            Dim Row As DataGridViewRow = GridRow(G, "CPDataGridViewTextBoxColumn", 6)
+            G.GetType.GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(G,
+                {New DataGridViewCellMouseEventArgs(0, Row.Index, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
             Assert.False(F.DataGridView1.Columns("CG_1").Visible)
             Assert.True(F.DataGridView1.Columns("CG_2").Visible)
             TypeInto(F.DataGridView1, F.DataGridView1.Rows(0).Cells("CG_2"), "")
