@@ -79,6 +79,8 @@ Partial Public Class CurriculaForm
                 CurCell = Nothing
             Next
         Next
+        ' Mono does not redraw a cell when only its style changes.
+        CurriculaDataGridView.Invalidate()
     End Sub
     ''' <summary>
     ''' The result is index-aligned with the given column names. Each colour comes from the school
@@ -108,6 +110,8 @@ Partial Public Class CurriculaForm
                 RRow.Cells(SchoolGroupsColumns(I)).Style.BackColor = SchoolGroupsColumnsColors(I)
             Next
         Next
+        ' Mono does not redraw a cell when only its style changes.
+        CurriculaDataGridView.Invalidate()
     End Sub
     Private Sub ShowTeachers()
         Dim SchoolGroupsColumns = (From X As DataGridViewColumn In CurriculaDataGridView.Columns Where _
@@ -169,6 +173,8 @@ Partial Public Class CurriculaForm
                 CurCell = Nothing
             Next
         Next
+        ' Mono does not redraw a cell when only its style changes.
+        CurriculaDataGridView.Invalidate()
     End Sub
 #Region "Show Numbers"
     Private Sub CallNumberOfStudents()

@@ -211,6 +211,8 @@ Partial Public Class CurriculaForm
     End Sub
     Private Sub SetDefaultCurricula_Click(sender As Object, e As EventArgs) Handles SetDefaultCurricula.Click
         SetDefaultCurriculaSub()
+        ' The rows added for new subjects have no colours yet.
+        PaintInCurrentMode()
     End Sub
 
     Private Sub ForChoosenSubjectsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForChoosenSubjectsToolStripMenuItem.Click

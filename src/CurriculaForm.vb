@@ -106,7 +106,13 @@ Partial Public Class CurriculaForm
         For Each Col As DataGridViewColumn In CurriculaDataGridView.Columns
             Col.SortMode = DataGridViewColumnSortMode.NotSortable
             If InStr(Col.Name, "CG_") = 1 Then
-                Col.HeaderText = CurDataSet.SchoolGroups.FindByCG(Val(Replace(Col.Name, "CG_", ""))).GN
+                ' A home-schooled group is named as FamilyGroupName names it: its class and "H".
+                Dim SGR As CurDataSet.SchoolGroupsRow = CurDataSet.SchoolGroups.FindByCG(Val(Replace(Col.Name, "CG_", "")))
+                Col.HeaderText = SGR.GN
+                If SGR.TOG = 2 Then
+                    Dim Halves As Integer() = (From X As CurDataSet.SchoolGroupsRow In CurDataSet.SchoolGroups.Select("TOG =2 AND GN ='" & SGR.GN & "'", "CG") Select X.CG).ToArray
+                    Col.HeaderText &= "H" & If(Halves.Length > 1, (Array.IndexOf(Halves, SGR.CG) + 1).ToString, "")
+                End If
                 Col.Width = 60
                 Col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             ElseIf Col.Name = "Subject" Then

@@ -100,6 +100,7 @@ Public Class CurriculaTests
             F.ComboBox1.SelectedValue = 2
             Assert.Equal(2, Global.AssistantPro.My.MySettings.Default.FilterTOG)
             Assert.Equal({"CG_4"}, ColumnNames(F))
+            Assert.Equal("5АH", F.CurriculaDataGridView.Columns("CG_4").HeaderText)
             F.ComboBox1.SelectedValue = 0
             ' As in the default plan: Русский язык first; by name: Математика first.
             F.ComboBox2.SelectedValue = 2
