@@ -265,6 +265,8 @@ Partial Public Class CurriculaForm
                 ' highlighting.
                 If ShowNoTeacherTimesheet Then
                     ShowTeachers()
+                ElseIf ShowNoStudentTimeSheet Then
+                    ShowStudents()
                 Else
                     InitialCPSPaint()
                 End If
@@ -346,6 +348,8 @@ Partial Public Class CurriculaForm
             ' The grid is repainted after the dialog closes, keeping the current highlight mode.
             If ShowNoTeacherTimesheet Then
                 ShowTeachers()
+            ElseIf ShowNoStudentTimeSheet Then
+                ShowStudents()
             Else
                 InitialCPSPaint()
             End If

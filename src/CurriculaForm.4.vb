@@ -176,10 +176,12 @@ Partial Public Class CurriculaForm
                 Next
             End If
 
-            ' The grid is repainted in the mode currently shown, teachers view or plain
-            ' curriculum.
+            ' The grid is repainted in the mode currently shown: teachers view, pupils view or
+            ' plain curriculum.
             If ShowNoTeacherTimesheet = True Then
                 ShowTeachers()
+            ElseIf ShowNoStudentTimeSheet Then
+                ShowStudents()
             Else
                 InitialCPSPaint()
             End If
@@ -255,6 +257,8 @@ Partial Public Class CurriculaForm
         ' current view.
         If ShowNoTeacherTimesheet = True Then
             ShowTeachers()
+        ElseIf ShowNoStudentTimeSheet Then
+            ShowStudents()
         Else
             InitialCPSPaint()
         End If
@@ -378,6 +382,7 @@ Partial Public Class CurriculaForm
             ChangeThroughTheYearForm.SetMe(CallFlag, ComboBox1.SelectedValue)
             ChangeThroughTheYearForm.ShowDialog()
             If ChangeThroughTheYearForm.UseMe = True Then
+                SetCurrentDGV()
             End If
         End If
     End Sub
@@ -418,6 +423,7 @@ Partial Public Class CurriculaForm
             ChangeCurThroughTheYearForm.SetMe(1, ComboBox1.SelectedValue)
             ChangeCurThroughTheYearForm.ShowDialog()
             If ChangeCurThroughTheYearForm.UseMe = True Then
+                SetCurrentDGV()
             End If
         End If
     End Sub
