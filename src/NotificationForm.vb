@@ -162,7 +162,7 @@ Public Class NotificationForm
             If DataGridView2.Columns(e.ColumnIndex).Name = "BotTextDataGridViewTextBoxColumn" Then
                 Dim DefaultValue As String = "Подписант от лица школы"
                 If Not IsDBNull(DataGridView2.Rows(e.RowIndex).Cells("BotTextDataGridViewTextBoxColumn").Value) Then DefaultValue = DataGridView2.Rows(e.RowIndex).Cells("BotTextDataGridViewTextBoxColumn").Value
-                Dim R As String = InputBox("Кто будет подписывать документ?", vbExclamation, DefaultValue)
+                Dim R As String = InputBox("Кто будет подписывать документ?", My.MySettings.Default.ProjectNick, DefaultValue)
                 ' InputBox also returns "" on Cancel, so cancelling shows this message and keeps
                 ' the old value.
                 If R = "" Then
