@@ -145,6 +145,9 @@ Public Class PrintCurricula
         ' When nothing has changed, the database is not called at all.
         If mySQL.Length > 0 Then
             ApplySQLArrayToDB(mySQL, False, True)
+            ' The plan form's copy is read again, so that the next print from it starts from what
+            ' was saved (saved subjects count as in the database, with their new PR).
+            DefaultCur.SetMe()
         End If
     End Sub
 

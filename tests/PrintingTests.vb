@@ -149,6 +149,51 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
+    Public Sub CurriculumPrintWritesPartsAndSubjectAreas()
+        Seed()
+        Dim Saved As New List(Of String), Plan As String() = {}, Tariff As String() = {}, Reopened As String() = {}, Shown1 = 0, Shown2 = 0
+        Dim Q = "SELECT string_agg(cp || ':' || partofcur || ':' || pr1, ' ' ORDER BY cp) FROM default_cur WHERE cs = 1"
+        Dim SetCell = Sub(P As PrintCurricula, Subject As String, Column As String, Value As Integer)
+                          P.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells("SubjectNameDataGridViewTextBoxColumn").Value = Subject).Cells(Column).Value = Value
+                      End Sub
+        Dim C As New CurriculaForm
+        C.InitMe()
+        C.Show()
+        ' The work on the modal print form is queued, so that its own message boxes get answered.
+        Dim Later = Function(Work As Action(Of PrintCurricula)) Sub(Form) Form.BeginInvoke(Sub() Work(Form))
+        Using D As New DialogAnswerer(Later(
+            Sub(P)
+                ' Физика: "Внеур. деят-ть", area 5; then Русский язык: area 1.
+                SetCell(P, "Физика", "PartOfCurDataGridViewTextBoxColumn", 3)
+                SetCell(P, "Физика", "PRDataGridViewTextBoxColumn", 5)
+                P.Button1.PerformClick()
+                Saved.Add(CStr(TestSchool.Scalar(Q)))
+                SetCell(P, "Русский язык", "PRDataGridViewTextBoxColumn", 1)
+                P.Button1.PerformClick()
+                Saved.Add(CStr(TestSchool.Scalar(Q)))
+                Plan = P.PrintingDataSet.Curricula.Where(Function(R) R.CodePosition > 0).Select(Function(R) String.Join(" ", R.Subject, R.GN, R.HPW, R.PartOfIt, R.PR)).ToArray
+                Tariff = P.PrintingDataSet.CurriculaFinance.Select("GN <> 'Всего' AND PR < 100500", "Subject").Select(Function(R) String.Join(" ", R("Subject"), R("GN"), R("H"), R("PartOfIt"))).ToArray
+                Shown1 = Shown(P.ReportViewer1) : Shown2 = Shown(P.ReportViewer2)
+                P.Close()
+            End Sub))
+            C.Button3.PerformClick()
+            ' Opened again from the same plan: the saved choices are shown, and closing sends nothing new.
+            D.OnForm = Later(Sub(P)
+                                 Reopened = P.PrintingDataSet.SubjectsProperties.Select(Function(R) R.CP & ":" & R.PartOfCur & ":" & R.PR).OrderBy(Function(X) X).ToArray
+                                 P.Close()
+                             End Sub)
+            C.Button3.PerformClick()
+            Assert.Equal({"1:1:1", "18:3:5", "8:1:300"}, Reopened)
+            Assert.Empty(D.Messages)
+        End Using
+        C.Dispose()
+        Assert.Equal({"1:1:300 8:1:300 18:3:5", "1:1:1 8:1:300 18:3:5"}, Saved)
+        Assert.Equal({"Математика 6Б 4.5 1 300", "Русский язык 5А 5 1 1", "Физика 6Б 2/0 3 5"}, Plan.OrderBy(Function(X) X).ToArray)
+        Assert.Equal({"Математика 6Б 4.5 1", "Русский язык 5А 5 1", "Физика 6Б 2 3"}, Tariff)
+        Assert.True(Shown1 > 3 And Shown2 > 3)
+    End Sub
+
+    <Fact>
     Public Sub ClassTeachersOnTheWorkingDate()
         Seed()
         ' 6Б gets Петров from 01.10.2024: not yet on 01.09.2024.
