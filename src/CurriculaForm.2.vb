@@ -265,6 +265,8 @@ Partial Public Class CurriculaForm
                 ' highlighting.
                 If ShowNoTeacherTimesheet Then
                     ShowTeachers()
+                ElseIf ShowNoStudentTimeSheet Then
+                    ShowStudents()
                 Else
                     InitialCPSPaint()
                 End If
@@ -346,6 +348,8 @@ Partial Public Class CurriculaForm
             ' The grid is repainted after the dialog closes, keeping the current highlight mode.
             If ShowNoTeacherTimesheet Then
                 ShowTeachers()
+            ElseIf ShowNoStudentTimeSheet Then
+                ShowStudents()
             Else
                 InitialCPSPaint()
             End If
@@ -470,13 +474,13 @@ Partial Public Class CurriculaForm
     ''' The two highlight modes exclude each other. Clicking either button always clears the other
     ''' flag.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ShowNoStudentTimeSheet = False
         ShowNoTeacherTimesheet = Not ShowNoTeacherTimesheet
         ShowTeachers()
         SetButton4Text()
     End Sub
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ShowNoStudentTimeSheet = Not ShowNoStudentTimeSheet
         ShowNoTeacherTimesheet = False
         ShowStudents()
