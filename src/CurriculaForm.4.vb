@@ -420,5 +420,100 @@ Partial Public Class CurriculaForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Opens FamilyMaster for the family of the selected cell (a new family when the cell is empty
+    ''' or is not a class cell). When it was saved there, its lists come back here: classes to
+    ''' Families, metagroups to FamilyTimesheet, their hours, teachers and pupil counts to Family_H,
+    ''' family_ct1 and family_nc; the crossing loads it warned about are marked deleted. The
+    ''' database gets all this from "Сохранить и закрыть".
+    ''' </summary>
+    Private Sub DealWithMeta()
+        Dim CF As Integer = 0
+        Dim Cell As DataGridViewCell = CurriculaDataGridView.CurrentCell
+        If Not IsNothing(Cell) AndAlso InStr(Cell.OwningColumn.Name, "CG_") = 1 Then
+            CF = New FamilyClass(Val(Replace(Cell.OwningColumn.Name, "CG_", "")), Cell.OwningRow.Cells("CP").Value, CurDataSet).CF
+        End If
+        Dim FM As New FamilyMaster
+        FM.InitMe(CurDataSet, CF)
+        FM.ShowDialog()
+        If FM.UseMe = False Then Exit Sub
+        Dim AL As AllLists = FM.AllLists
+        Dim CGS() As Integer = (From X As AllLists.FamilyGroupsRow In AL.FamilyGroups.Select("IsDeleted =0") Select X.CG).ToArray
+        Dim CPS() As Integer = (From X As AllLists.MetagroupSubjectsRow In AL.MetagroupSubjects.Select("IsDeleted =0") Select X.CP).ToArray
+        ' The crossing families are looked up before this family's new classes and subjects are
+        ' here, or each crossing pair would match two families.
+        ClearCrossSections(CGS, CPS, CF)
+        ClearAllInFamily(New FamilyClass(CF, CurDataSet))
+        ' With no metagroup left the family itself is deleted.
+        Dim Alive As Boolean = CPS.Length > 0
+        If CF = 0 Then
+            If Not Alive Then Exit Sub
+            Dim NFam As CurDataSet.FamiliesKeyRow = CurDataSet.FamiliesKey.NewFamiliesKeyRow
+            NFam.CS = My.MySettings.Default.CodeSchool
+            NFam.CY = CodeOfTheYear()
+            CurDataSet.FamiliesKey.Rows.Add(NFam)
+            CF = NFam.CF
+        End If
+        CurDataSet.FamiliesKey.FindByCF(CF).IsDeleted = If(Alive, 0, 1)
+        For Each FR As CurDataSet.FamiliesRow In CurDataSet.Families.Select("CF =" & CF)
+            FR.IsDeleted = If(Alive AndAlso Array.IndexOf(CGS, FR.CG) > -1, 0, 1)
+        Next
+        For Each CG As Integer In CGS
+            If Alive AndAlso CurDataSet.Families.Select("CF =" & CF & " AND CG =" & CG).Length = 0 Then
+                Dim NFams As CurDataSet.FamiliesRow = CurDataSet.Families.NewFamiliesRow
+                NFams.CF = CF
+                NFams.CG = CG
+                CurDataSet.Families.Rows.Add(NFams)
+            End If
+        Next
+        ' A metagroup that FamilyMaster loaded keeps its CT2; a new one gets a key of FamilyTimesheet,
+        ' and its periods below follow it through NewCT2.
+        Dim OldCT2S() As Integer = (From X As CurDataSet.FamilyTimesheetRow In CurDataSet.FamilyTimesheet.Select("IsDeleted =0 AND CF =" & CF) Select X.CT2).ToArray
+        Dim NewCT2 As New Dictionary(Of Integer, Integer)
+        For Each MGS As AllLists.MetagroupSubjectsRow In AL.MetagroupSubjects
+            Dim FTS As CurDataSet.FamilyTimesheetRow
+            If Array.IndexOf(OldCT2S, MGS.CT2) > -1 Then
+                FTS = CurDataSet.FamilyTimesheet.FindByCT2(MGS.CT2)
+            ElseIf MGS.IsDeleted = 0 Then
+                FTS = CurDataSet.FamilyTimesheet.NewFamilyTimesheetRow
+                FTS.CF = CF
+                FTS.CP = MGS.CP
+                CurDataSet.FamilyTimesheet.Rows.Add(FTS)
+            Else
+                Continue For
+            End If
+            FTS.CP = MGS.CP
+            FTS.X = MGS.X
+            FTS.Y = MGS.Y
+            FTS.W = MGS.W
+            FTS.IsDeleted = MGS.IsDeleted
+            NewCT2.Add(MGS.CT2, FTS.CT2)
+        Next
+        ' FamilyMaster loaded the periods with DayOn <= DayOff of the loaded metagroups, and those
+        ' keep their keys; any other row there is new. The key is the first column of each table.
+        Dim PeriodsBack = Sub(Meta As DataTable, Family As DataTable)
+                              Dim OldKeys() As Object = (From X As DataRow In Family.Select("DayOn <= DayOff") Where Array.IndexOf(OldCT2S, X("CT2")) > -1 Select X(0)).ToArray
+                              For Each R As DataRow In Meta.Rows
+                                  If Not NewCT2.ContainsKey(R("CT2")) Then Continue For
+                                  Dim FR As DataRow
+                                  If Array.IndexOf(OldKeys, R(0)) > -1 Then
+                                      FR = Family.Rows.Find(R(0))
+                                  Else
+                                      FR = Family.NewRow
+                                      FR("DayOnOld") = New Date(1963, 1, 28)
+                                      FR("DayOffOld") = New Date(1963, 1, 28)
+                                  End If
+                                  For Each C As DataColumn In Meta.Columns
+                                      If C.Ordinal > 0 AndAlso Family.Columns.Contains(C.ColumnName) Then FR(C.ColumnName) = R(C)
+                                  Next
+                                  FR("CT2") = NewCT2(R("CT2"))
+                                  If FR.RowState = DataRowState.Detached Then Family.Rows.Add(FR)
+                              Next
+                          End Sub
+        PeriodsBack(AL.MetagroupHours, CurDataSet.Family_H)
+        PeriodsBack(AL.MetaGroupTeachers, CurDataSet.family_ct1)
+        PeriodsBack(AL.MetagroupNC, CurDataSet.family_nc)
+        PulishAFamily(New FamilyClass(CF, CurDataSet))
+    End Sub
 
 End Class

@@ -223,12 +223,13 @@ Public Class FamilyMaster
         Dim TopMGC As Integer = 0
         Dim MGCS() As Control = (From CTRL As Control In Controls.Cast(Of Object)() Where InStr(CTRL.Name, "MGC_") > 0).ToArray
         ' Every control whose name contains "MGC_" must be a MetaGroupControl, or this cast fails.
-        Dim CT2s() As Integer = (From X As MetaGroupControl In MGCS Select X.myCT2).ToArray
+        ' Removed blocks keep their rows, so their keys count too.
+        Dim CT2s() As Integer = (From X As MetaGroupControl In MGCS Select X.myCT2).Concat(From R As AllLists.MetagroupSubjectsRow In AllLists.MetagroupSubjects Select R.CT2).ToArray
         If CT2s.Length > 0 Then
             TopMGC = CT2s.Min
             ' New blocks get keys at or below -123456789, each one less than the current minimum,
-            ' so two added blocks never share a key; if the minimum is -123456790, the next is
-            ' -123456791.
+            ' so an added block never shares a key with another or with a removed one; if the
+            ' minimum is -123456790, the next is -123456791.
             If TopMGC > -123456789 Then
                 TopMGC = -123456789
             Else

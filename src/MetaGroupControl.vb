@@ -139,6 +139,7 @@ Public Class MetaGroupControl
         NewX = Math.Round(NewX, 0)
         Me.Left = NewY * HorisontalStep
         Me.Top = NewX * VerticalStep
+        SendMyCoordinatesToDataBase()
 
         'Определяем прямоугольник корзинки, проверяем пересечение и при согласии удаляем метагруппу
         Dim Ar As Rectangle = New Rectangle(0, 0, 1, 1)
@@ -235,6 +236,9 @@ Public Class MetaGroupControl
             Hours.Text = "9.75"
             Me.Height = Val(Replace(Hours.Text, ",", ".")) * 4 * VerticalStep
         End If
+        ' The hours go to the metagroup's current hours record, as the Hours label reads them.
+        Dim mgh As AllLists.MetagroupHoursRow() = ParentAllLists().MetagroupHours.Select("CT2 =" & myCT2 & " AND " & CurrentDateFilter())
+        If mgh.Length = 1 Then mgh(0).H = Val(Replace(Hours.Text, ",", "."))
     End Sub
 
     Private Sub BottomLabel_MouseDown(sender As Object, e As MouseEventArgs) Handles BottomLabel.MouseDown
@@ -246,6 +250,7 @@ Public Class MetaGroupControl
         Dim NewY As Single = Me.Width / HorisontalStep
         NewY = Math.Round(NewY, 0)
         Me.Width = NewY * HorisontalStep
+        SendMyCoordinatesToDataBase()
     End Sub
 
     Private Sub RightLabel_MouseDown(sender As Object, e As MouseEventArgs) Handles RightLabel.MouseDown
