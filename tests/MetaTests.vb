@@ -1,0 +1,105 @@
+Imports System.Reflection
+Imports AssistantPro
+
+''' <summary>
+''' Metagroups: FamilyMaster (classes, tiles and their lists through ListForm), and CurriculaForm's
+''' DealWithMeta, which writes a saved FamilyMaster back into the curriculum.
+''' </summary>
+Public Class MetaTests
+    ''' <summary>
+    ''' Classes 5А (25 pupils) and 5Б (24), two teachers, and family 1: both classes, two half-class
+    ''' tiles of Математика (CT2 1 at X 0 and CT2 2 at X 50), 2 hours each.
+    ''' </summary>
+    Private Shared Function School() As CurDataSet
+        TestSchool.Reset()
+        Exec("INSERT INTO schoolgroups (cs, cy, gn, tog) VALUES (1, 1, '5А', 1), (1, 1, '5Б', 1);",
+             "INSERT INTO schoolgroupnos (cg, dayon, nc) VALUES (1, '2024-09-01', 25), (2, '2024-09-01', 24);",
+             "INSERT INTO tarif1 (cs, fio, dayon, dayoff) VALUES (1, 'Иванова Анна Петровна', '2024-09-01', '2025-08-31'), (1, 'Петров Пётр Ильич', '2024-09-01', '2025-08-31');",
+             "INSERT INTO familieskey (cs, cy) VALUES (1, 1);",
+             "INSERT INTO families (cf, cg) VALUES (1, 1), (1, 2);",
+             "INSERT INTO familytimesheet (cf, cp, w, x, y) VALUES (1, 8, 50, 0, 0), (1, 8, 50, 50, 0);",
+             "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (1, 2, '2024-09-01', '2025-08-31'), (2, 2, '2024-09-01', '2025-08-31');")
+        Return Load()
+    End Function
+
+    Private Shared Function Load() As CurDataSet
+        Dim CDS As New CurDataSet
+        CDS.SchoolGroups.SetMe()
+        CDS.schoolGroupnos.SetMe()
+        CDS.SchoolGroups.SetNC(CDS.schoolGroupnos)
+        CDS.Tarif1.SetMe()
+        CDS.FamiliesKey.SetMe()
+        CDS.Families.SetMe()
+        CDS.FamilyTimesheet.SetMe()
+        CDS.Family_H.SetMe()
+        CDS.family_ct1.SetMe()
+        CDS.family_nc.SetMe()
+        Return CDS
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's mouse event as a click of the left button at (X, Y) would.
+    ''' </summary>
+    Private Shared Sub Mouse(C As Control, EventName As String, X As Integer, Y As Integer)
+        GetType(Control).GetMethod("On" & EventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New MouseEventArgs(MouseButtons.Left, 1, X, Y, 0)})
+    End Sub
+
+    Private Shared Function Tile(FM As FamilyMaster, CT2 As Integer) As MetaGroupControl
+        Return FM.Controls("MGC_" & CT2)
+    End Function
+
+    <Fact>
+    Public Sub ListFormEditsATilesHoursPupilsAndTeachers()
+        Dim FM As New FamilyMaster
+        FM.InitMe(School(), 1)
+        FM.Show()
+        Dim T As MetaGroupControl = Tile(FM, 1)
+        ' Hours: the current record changes, and an added period is kept beside it.
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim LF As ListForm = F
+                                          Assert.Equal("Математика. Недельная нагрузка", LF.Text)
+                                          LF.DataGridView1.Rows(0).Cells("HDataGridViewTextBoxColumn").Value = 3.5
+                                          LF.Button2.PerformClick()
+                                          LF.DataGridView1.Rows(1).Cells("HDataGridViewTextBoxColumn").Value = 1
+                                          LF.DataGridView1.Rows(1).Cells("DayOnDataGridViewTextBoxColumn").Value = #9/1/2025#
+                                          LF.Button1.PerformClick()
+                                      End Sub)
+            Mouse(T.Hours, "MouseClick", 5, 5)
+        End Using
+        Assert.Equal("3.50", Replace(T.Hours.Text, ",", "."))
+        Assert.Equal({"-123456789:1:2025-09-01", "1:3.5:2024-09-01"},
+                     (From R In FM.AllLists.MetagroupHours Where R.CT2 = 1 Order By R.CFH Select R.CFH & ":" & R.H & ":" & Format(R.DayOn, "yyyy-MM-dd")).ToArray)
+        ' Pupils: a new count for the tile.
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim LF As ListForm = F
+                                          LF.Button2.PerformClick()
+                                          LF.DataGridView1.Rows(0).Cells("NCDataGridViewTextBoxColumn").Value = 12
+                                          LF.DataGridView1.Rows(0).Cells("NC1DataGridViewTextBoxColumn").Value = 1
+                                          LF.Button1.PerformClick()
+                                      End Sub)
+            Mouse(T.NC, "MouseClick", 5, 5)
+        End Using
+        Assert.Equal("12/1/0", T.NC.Text)
+        ' Teachers: the list is MetagroupTeachers inside ListForm, and its own button saves.
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim LF As ListForm = F
+                                          Dim MT As MetagroupTeachers = LF.Controls.Find("MetagroupTeachers", True).Single
+                                          LF.Button2.PerformClick()
+                                          MT.DataGridView1.Rows(0).Cells("CT1DataGridViewTextBoxColumn").Value = 2
+                                          MT.Button1.PerformClick()
+                                      End Sub)
+            Mouse(T.FIO, "MouseClick", 5, 5)
+        End Using
+        Assert.Equal("Петров Пётр Ильич", T.FIO.Text)
+        ' Closing without "Сохранить" changes nothing.
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim LF As ListForm = F
+                                          LF.Button2.PerformClick()
+                                          LF.Close()
+                                      End Sub)
+            Mouse(T.Hours, "MouseClick", 5, 5)
+        End Using
+        Assert.Equal(2, FM.AllLists.MetagroupHours.Select("CT2 =1").Length)
+        FM.Close()
+    End Sub
+End Class
