@@ -30,7 +30,7 @@ Public Class MetagroupTeachers
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Validate()
+        DataGridView1.EndEdit()
         MetaGroupTeachersBindingSource.EndEdit()
         ListForm.WriteBack(AllLists.MetaGroupTeachers, FamilyLists.MetaGroupTeachers)
         ParentForm.Close()

@@ -48,6 +48,59 @@ Public Class MetaTests
         Return FM.Controls("MGC_" & CT2)
     End Function
 
+    ''' <summary>
+    ''' Holds or lets go of Ctrl in Mono's X11 keyboard state, which Control.ModifierKeys reads.
+    ''' </summary>
+    Private Shared Sub Ctrl(Down As Boolean)
+        Dim KB = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim Keys As Byte() = KB.GetType.GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(KB)
+        Keys(17) = If(Down, &H80, 0)
+    End Sub
+
+    <Fact>
+    Public Sub FamilyMasterMovesResizesSelectsSpreadsAndAlignsTiles()
+        Dim FM As New FamilyMaster
+        FM.InitMe(School(), 1)
+        FM.Show()
+        Dim T1 As MetaGroupControl = Tile(FM, 1), T2 As MetaGroupControl = Tile(FM, 2)
+        Dim S As Integer = T1.HorisontalStep
+        Dim Geometry = Function(CT2 As Integer)
+                           Dim R = FM.AllLists.MetagroupSubjects.FindByCT2(CT2)
+                           Return R.X & "/" & R.Y & "/" & R.W
+                       End Function
+        ' Moved by its header, tile 2 (X 50) snaps to the step, and the snapped place is stored:
+        ' left 12 steps of 20 and the first row below.
+        Mouse(T2.Subject, "MouseDown", 100, 5)
+        Mouse(T2.Subject, "MouseMove", 100 + 2 * S + S \ 3, 50)
+        Mouse(T2.Subject, "MouseUp", 100 + 2 * S + S \ 3, 50)
+        Assert.Equal("60/1/50", Geometry(2))
+        ' Narrowed by its right strip, tile 1 snaps to 8 steps: 40%.
+        Mouse(T1.RightLabel, "MouseDown", 2, 2)
+        Mouse(T1.RightLabel, "MouseMove", 2 - 2 * S - S \ 3, 2)
+        Mouse(T1.RightLabel, "MouseUp", 2 - 2 * S - S \ 3, 2)
+        Assert.Equal("0/0/40", Geometry(1))
+        ' Stretched by its bottom strip from 2 to 3 hours, it stores the hours.
+        Mouse(T1.BottomLabel, "MouseDown", 2, 2)
+        Mouse(T1.BottomLabel, "MouseMove", 2, 39)
+        Mouse(T1.BottomLabel, "MouseUp", 2, 39)
+        Assert.Equal("3.00", Replace(T1.Hours.Text, ",", "."))
+        Assert.Equal(3, FM.AllLists.MetagroupHours.FindByCFH(1).H)
+        ' A click selects one tile; with Ctrl held, a second one joins and the buttons open.
+        Mouse(T1.BottomLabel, "MouseClick", 2, 2)
+        Mouse(T2.RightLabel, "MouseClick", 2, 2)
+        Assert.False(T1.IsSelected)
+        Assert.False(FM.Button3.Enabled)
+        Ctrl(True)
+        Mouse(T1.BottomLabel, "MouseClick", 2, 2)
+        Ctrl(False)
+        Assert.True(T1.IsSelected And T2.IsSelected And FM.Button3.Enabled And FM.Button4.Enabled And FM.Button5.Enabled)
+        ' Spread shares the strip between them, align puts both on the top row.
+        FM.Button3.PerformClick()
+        FM.Button4.PerformClick()
+        Assert.Equal({"0/0/50", "50/0/50"}, {Geometry(1), Geometry(2)})
+        FM.Close()
+    End Sub
+
     <Fact>
     Public Sub ListFormEditsATilesHoursPupilsAndTeachers()
         Dim FM As New FamilyMaster
@@ -100,6 +153,29 @@ Public Class MetaTests
             Mouse(T.Hours, "MouseClick", 5, 5)
         End Using
         Assert.Equal(2, FM.AllLists.MetagroupHours.Select("CT2 =1").Length)
+        FM.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FamilyMasterRemovesAClassCountsPupilsAndNeedsTheCurriculumToSave()
+        Dim FM As New FamilyMaster
+        FM.InitMe(School(), 1)
+        FM.Show()
+        Assert.Equal("Всего учеников 49/0/0", FM.Label2.Text)
+        Using D As New DialogAnswerer()
+            Dim Row As Integer = (From R As DataGridViewRow In FM.DataGridView1.Rows Where R.Cells("CGDataGridViewTextBoxColumn").Value = 2 Select R.Index).Single
+            GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(FM.DataGridView1,
+                {New DataGridViewCellMouseEventArgs(-1, Row, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
+            Assert.Equal({"Удалить класс?"}, D.Messages)
+        End Using
+        Assert.Equal("Всего учеников 25/0/0", FM.Label2.Text)
+        Assert.Equal(1, FM.AllLists.FamilyGroups.FindByCG(2).IsDeleted)
+        ' The crossing check needs an open curriculum; without one, nothing is saved.
+        Using D As New DialogAnswerer()
+            FM.Button1.PerformClick()
+            Assert.StartsWith("Не удалось найти открытую форму учебного плана", D.Messages.Single)
+        End Using
+        Assert.False(FM.UseMe)
         FM.Close()
     End Sub
 End Class
