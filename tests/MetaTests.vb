@@ -178,4 +178,149 @@ Public Class MetaTests
         Assert.False(FM.UseMe)
         FM.Close()
     End Sub
+
+    ''' <summary>
+    ''' What the grid's new row commits when a class is picked there. Under Mono the new row of a
+    ''' bound grid cannot be used (it commits an empty row first, which this table refuses), so the
+    ''' row goes in as the grid would put it, and the grid's end of edit recounts the pupils.
+    ''' </summary>
+    Private Shared Sub AddClass(FM As FamilyMaster, CG As Integer)
+        FM.AllLists.FamilyGroups.Rows.Add(CG, 100500, Nothing, 0, 0)
+        GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(FM.DataGridView1, {New DataGridViewCellEventArgs(0, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Opens one of a tile's lists (its FIO, NC or Hours label) and fills a new period's cells.
+    ''' </summary>
+    Private Shared Sub AddPeriod(L As Label, Values As Dictionary(Of String, Object))
+        Using D As DialogAnswerer = Inner(Of ListForm)(Sub(LF)
+                                          Dim MT As MetagroupTeachers = LF.Controls.Find("MetagroupTeachers", True).SingleOrDefault
+                                          LF.Button2.PerformClick()
+                                          Dim G As DataGridView = If(IsNothing(MT), LF.DataGridView1, MT.DataGridView1)
+                                          For Each V In Values
+                                              G.Rows(G.Rows.Count - 1).Cells(V.Key).Value = V.Value
+                                          Next
+                                          If IsNothing(MT) Then LF.Button1.PerformClick() Else MT.Button1.PerformClick()
+                                      End Sub)
+            Mouse(L, "MouseClick", 5, 5)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers the dialogs opened from inside another one: forms of type T go to Act, message
+    ''' boxes are answered, and the dialog already open underneath is left alone.
+    ''' </summary>
+    Private Shared Function Inner(Of T As Form)(Optional Act As Action(Of T) = Nothing) As DialogAnswerer
+        Return New DialogAnswerer(Sub(F)
+                                      If TypeOf F Is T AndAlso Not IsNothing(Act) Then Act(F)
+                                  End Sub)
+    End Function
+
+    Private Shared Function Cell(CF As CurriculaForm, CP As Integer, CG As Integer) As DataGridViewCell
+        Return (From R As DataGridViewRow In CF.CurriculaDataGridView.Rows Where R.Cells("CP").Value = CP Select R.Cells("CG_" & CG)).Single
+    End Function
+
+    <Fact>
+    Public Sub AMetagroupOfTwoClassesIsSavedByTheCurriculumAndReloads()
+        TestSchool.Reset()
+        Exec("INSERT INTO schoolgroups (cs, cy, gn, tog) VALUES (1, 1, '5А', 1), (1, 1, '5Б', 1);",
+             "INSERT INTO tarif1 (cs, fio, dayon, dayoff) VALUES (1, 'Иванова Анна Петровна', '2024-09-01', '2025-08-31'), (1, 'Петров Пётр Ильич', '2024-09-01', '2025-08-31');")
+        Dim CF As New CurriculaForm
+        CF.InitMe()
+        CF.Show()
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim FM As FamilyMaster = F
+                                          AddClass(FM, 1)
+                                          AddClass(FM, 2)
+                                          FM.Button2.PerformClick()
+                                          FM.Button2.PerformClick()
+                                          Dim T1 As MetaGroupControl = Tile(FM, -123456789), T2 As MetaGroupControl = Tile(FM, -123456790)
+                                          ' Both start at the left; tile 2 goes a step right, then both are spread.
+                                          Mouse(T2.Subject, "MouseDown", 100, 5)
+                                          Mouse(T2.Subject, "MouseMove", 100 + T2.HorisontalStep, 5)
+                                          Mouse(T2.Subject, "MouseUp", 100 + T2.HorisontalStep, 5)
+                                          Mouse(T1.BottomLabel, "MouseClick", 2, 2)
+                                          Ctrl(True)
+                                          Mouse(T2.BottomLabel, "MouseClick", 2, 2)
+                                          Ctrl(False)
+                                          FM.Button3.PerformClick()
+                                          Using D2 As DialogAnswerer = Inner(Of SearchSubject)(Sub(SS)
+                                                                             SS.TextBox1.Text = "Математика"
+                                                                             SS.Button1.PerformClick()
+                                                                         End Sub)
+                                              FM.Button5.PerformClick()
+                                          End Using
+                                          ' The subject brings one hour from the first day of the year.
+                                          Using D2 As DialogAnswerer = Inner(Of ListForm)(Sub(LF)
+                                                                             LF.DataGridView1.Rows(0).Cells("HDataGridViewTextBoxColumn").Value = 3
+                                                                             LF.Button1.PerformClick()
+                                                                         End Sub)
+                                              Mouse(T2.Hours, "MouseClick", 5, 5)
+                                          End Using
+                                          AddPeriod(T1.FIO, New Dictionary(Of String, Object) From {{"CT1DataGridViewTextBoxColumn", 1}})
+                                          AddPeriod(T2.FIO, New Dictionary(Of String, Object) From {{"CT1DataGridViewTextBoxColumn", 2}})
+                                          AddPeriod(T1.NC, New Dictionary(Of String, Object) From {{"NCDataGridViewTextBoxColumn", 25}})
+                                          AddPeriod(T2.NC, New Dictionary(Of String, Object) From {{"NCDataGridViewTextBoxColumn", 24}, {"NC1DataGridViewTextBoxColumn", 1}})
+                                          Using D2 As DialogAnswerer = Inner(Of Form)()
+                                              FM.Button1.PerformClick()
+                                              Assert.Empty(D2.Messages)
+                                          End Using
+                                      End Sub)
+            CF.MetaGroupsMenuItem.PerformClick()
+        End Using
+        Assert.Equal("1/3", Cell(CF, 8, 1).Value)
+        CF.Button2.PerformClick()
+
+        Dim CDS As CurDataSet = Load()
+        Assert.Equal(0, CDS.FamiliesKey.Single.IsDeleted)
+        Assert.Equal({1, 2}, (From R In CDS.Families Where R.IsDeleted = 0 Order By R.CG Select R.CG).ToArray)
+        Assert.Equal({"8:0:50:1:25", "8:50:50:2:24"},
+                     (From R In CDS.FamilyTimesheet Order By R.X
+                      Select R.CP & ":" & R.X & ":" & R.W & ":" & CDS.family_ct1.Single(Function(T) T.CT2 = R.CT2).CT1 & ":" & CDS.family_nc.Single(Function(N) N.CT2 = R.CT2).NC).ToArray)
+        Assert.Equal("1/3", New FamilyClass(CDS.FamiliesKey.Single.CF, CDS).CurString(CDS, 8))
+    End Sub
+
+    <Fact>
+    Public Sub SavingAMetagroupDeletesTheLoadsItCrossesAndWhatWasRemovedFromIt()
+        School()
+        ' Family 2: 5В alone in Математика, which family 1 takes over when 5В joins it.
+        Exec("INSERT INTO schoolgroups (cs, cy, gn, tog) VALUES (1, 1, '5В', 1);",
+             "INSERT INTO familieskey (cs, cy) VALUES (1, 1);",
+             "INSERT INTO families (cf, cg) VALUES (2, 3);",
+             "INSERT INTO familytimesheet (cf, cp) VALUES (2, 8);",
+             "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (3, 4, '2024-09-01', '2025-08-31');")
+        Dim CF As New CurriculaForm
+        CF.InitMe()
+        CF.Show()
+        CF.CurriculaDataGridView.CurrentCell = Cell(CF, 8, 1)
+        Dim Warning As String = ""
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim FM As FamilyMaster = F
+                                          AddClass(FM, 3)
+                                          Using D2 As DialogAnswerer = Inner(Of Form)()
+                                              ' 5Б leaves, and tile 2 goes to the bin.
+                                              Dim Row As Integer = (From R As DataGridViewRow In FM.DataGridView1.Rows Where R.Cells("CGDataGridViewTextBoxColumn").Value = 2 Select R.Index).Single
+                                              GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(FM.DataGridView1,
+                                                  {New DataGridViewCellMouseEventArgs(-1, Row, 2, 2, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))})
+                                              Dim T2 As MetaGroupControl = Tile(FM, 2)
+                                              Dim dX As Integer = FM.TableLayoutPanel1.Left + FM.PictureBox1.Left + 10 - T2.Left
+                                              Dim dY As Integer = FM.PictureBox1.Top + 10 - T2.Top
+                                              Mouse(T2.Subject, "MouseDown", 100, 5)
+                                              Mouse(T2.Subject, "MouseMove", 100 + dX, 5 + dY)
+                                              Mouse(T2.Subject, "MouseUp", 100 + dX, 5 + dY)
+                                              FM.Button1.PerformClick()
+                                              Assert.Equal({"Удалить класс?", "Удалить метагруппу?"}, D2.Messages.Take(2))
+                                              Warning = D2.Messages.Last
+                                          End Using
+                                      End Sub)
+            CF.MetaGroupsMenuItem.PerformClick()
+        End Using
+        Assert.Contains(vbLf & "5В Математика" & vbLf, Warning)
+        CF.Button2.PerformClick()
+
+        Dim CDS As CurDataSet = Load()
+        Assert.Equal("1:0 2:1", String.Join(" ", From R In CDS.FamiliesKey Order By R.CF Select R.CF & ":" & R.IsDeleted))
+        Assert.Equal("1:1:0 1:2:1 1:3:0 2:3:1", String.Join(" ", From R In CDS.Families Order By R.CF, R.CG Select R.CF & ":" & R.CG & ":" & R.IsDeleted))
+        Assert.Equal("1:0 2:1 3:1", String.Join(" ", From R In CDS.FamilyTimesheet Order By R.CT2 Select R.CT2 & ":" & R.IsDeleted))
+    End Sub
 End Class
