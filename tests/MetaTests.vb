@@ -157,7 +157,7 @@ Public Class MetaTests
     End Sub
 
     <Fact>
-    Public Sub FamilyMasterRemovesAClassCountsPupilsAndNeedsTheCurriculumToSave()
+    Public Sub FamilyMasterRemovesAndAddsClassesCountsPupilsAndNeedsTheCurriculumToSave()
         Dim FM As New FamilyMaster
         FM.InitMe(School(), 1)
         FM.Show()
@@ -170,6 +170,10 @@ Public Class MetaTests
         End Using
         Assert.Equal("Всего учеников 25/0/0", FM.Label2.Text)
         Assert.Equal(1, FM.AllLists.FamilyGroups.FindByCG(2).IsDeleted)
+        ' "Добавить класс" takes the first class not in the complex: the removed one comes back.
+        FM.Button6.PerformClick()
+        Assert.Equal("Всего учеников 49/0/0", FM.Label2.Text)
+        Assert.Equal(0, FM.AllLists.FamilyGroups.FindByCG(2).IsDeleted)
         ' The crossing check needs an open curriculum; without one, nothing is saved.
         Using D As New DialogAnswerer()
             FM.Button1.PerformClick()
@@ -177,16 +181,6 @@ Public Class MetaTests
         End Using
         Assert.False(FM.UseMe)
         FM.Close()
-    End Sub
-
-    ''' <summary>
-    ''' What the grid's new row commits when a class is picked there. Under Mono the new row of a
-    ''' bound grid cannot be used (it commits an empty row first, which this table refuses), so the
-    ''' row goes in as the grid would put it, and the grid's end of edit recounts the pupils.
-    ''' </summary>
-    Private Shared Sub AddClass(FM As FamilyMaster, CG As Integer)
-        FM.AllLists.FamilyGroups.Rows.Add(CG, 100500, Nothing, 0, 0)
-        GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(FM.DataGridView1, {New DataGridViewCellEventArgs(0, 0)})
     End Sub
 
     ''' <summary>
@@ -230,8 +224,8 @@ Public Class MetaTests
         CF.Show()
         Using D As New DialogAnswerer(Sub(F)
                                           Dim FM As FamilyMaster = F
-                                          AddClass(FM, 1)
-                                          AddClass(FM, 2)
+                                          FM.Button6.PerformClick()
+                                          FM.Button6.PerformClick()
                                           FM.Button2.PerformClick()
                                           FM.Button2.PerformClick()
                                           Dim T1 As MetaGroupControl = Tile(FM, -123456789), T2 As MetaGroupControl = Tile(FM, -123456790)
@@ -296,7 +290,7 @@ Public Class MetaTests
         Dim Warning As String = ""
         Using D As New DialogAnswerer(Sub(F)
                                           Dim FM As FamilyMaster = F
-                                          AddClass(FM, 3)
+                                          FM.Button6.PerformClick()
                                           Using D2 As DialogAnswerer = Inner(Of Form)()
                                               ' 5Б leaves, and tile 2 goes to the bin.
                                               Dim Row As Integer = (From R As DataGridViewRow In FM.DataGridView1.Rows Where R.Cells("CGDataGridViewTextBoxColumn").Value = 2 Select R.Index).Single
