@@ -28,8 +28,7 @@ Partial Class FamilyMaster
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New AssistantPro.BoundDataGridView()
         Me.CGDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.SchoolGroupsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.AllLists = New AssistantPro.AllLists()
@@ -61,7 +60,6 @@ Partial Class FamilyMaster
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.Button1, 0, 7)
         Me.TableLayoutPanel1.Controls.Add(Me.Button2, 0, 4)
-        Me.TableLayoutPanel1.Controls.Add(Me.Button6, 0, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.DataGridView1, 0, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.PictureBox1, 0, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel4, 0, 0)
@@ -107,22 +105,8 @@ Partial Class FamilyMaster
         Me.Button2.Text = "Добавить метагруппу"
         Me.Button2.UseVisualStyleBackColor = True
         '
-        'Button6
-        '
-        Me.Button6.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Button6.ForeColor = System.Drawing.Color.Green
-        Me.Button6.Location = New System.Drawing.Point(2, 251)
-        Me.Button6.Margin = New System.Windows.Forms.Padding(0)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(236, 40)
-        Me.Button6.TabIndex = 11
-        Me.Button6.Text = "Добавить класс"
-        Me.Button6.UseVisualStyleBackColor = True
-        '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.AllowUserToResizeColumns = False
         Me.DataGridView1.AllowUserToResizeRows = False
@@ -153,6 +137,7 @@ Partial Class FamilyMaster
         '
         'CGDataGridViewTextBoxColumn
         '
+        Me.CGDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CGDataGridViewTextBoxColumn.DataPropertyName = "CG"
         Me.CGDataGridViewTextBoxColumn.DataSource = Me.SchoolGroupsBindingSource
         Me.CGDataGridViewTextBoxColumn.DisplayMember = "GN"
@@ -333,7 +318,7 @@ Partial Class FamilyMaster
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
-    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents DataGridView1 As AssistantPro.BoundDataGridView
     Friend WithEvents FamilyGroupsBindingSource As BindingSource
     Friend WithEvents AllLists As AllLists
     Friend WithEvents SchoolGroupsBindingSource As BindingSource
@@ -347,6 +332,5 @@ Partial Class FamilyMaster
     Friend WithEvents Button3 As Button
     Friend WithEvents Button4 As Button
     Friend WithEvents Button5 As Button
-    Friend WithEvents Button6 As Button
     Friend WithEvents TableLayoutPanel4 As Global.System.Windows.Forms.TableLayoutPanel
 End Class

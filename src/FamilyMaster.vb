@@ -241,26 +241,6 @@ Public Class FamilyMaster
         PublishARectangle(TopMGC, New Rectangle(0, 0, 50, 1), {0, 0, 0})
     End Sub
 
-    ''' <summary>
-    ''' Adds the first class that is not in the complex (one removed earlier comes back); the list
-    ''' then changes it to the one wanted. The grid's own new row is off: under Mono it commits an
-    ''' empty row first, which FamilyGroups refuses.
-    ''' </summary>
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        For Each SGR As AllLists.SchoolGroupsRow In AllLists.SchoolGroups
-            Dim FGR As AllLists.FamilyGroupsRow = AllLists.FamilyGroups.FindByCG(SGR.CG)
-            If IsNothing(FGR) Then
-                AllLists.FamilyGroups.Rows.Add(SGR.CG, Val(SGR.GN), SGR.GN, 0, 0)
-            ElseIf FGR.IsDeleted = 1 Then
-                FGR.IsDeleted = 0
-            Else
-                Continue For
-            End If
-            CalkChildren()
-            Exit Sub
-        Next
-    End Sub
-
     Public Sub RemoveMetaGroupControl(CT2 As Integer)
         Dim MGCR As AllLists.MetagroupSubjectsRow = AllLists.MetagroupSubjects.FindByCT2(CT2)
         ' The block is only marked deleted, so AllCorrect can tell a complex being emptied from

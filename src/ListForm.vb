@@ -2,8 +2,7 @@
 ''' The periods of one metagroup (CT2) in the open FamilyMaster: teachers, pupil counts or weekly
 ''' hours. The form edits a copy; "Сохранить" writes it back to FamilyMaster's AllLists and closes,
 ''' closing it any other way changes nothing. The teachers' list is MetagroupTeachers, shown inside
-''' this form. A period is added with "Добавить", not through the grid's new row: under Mono that
-''' row commits a blank row of defaults before the edited one (or fails on a column that has none).
+''' this form.
 ''' </summary>
 Public Class ListForm
     Dim FamilyLists As AllLists
@@ -17,12 +16,10 @@ Public Class ListForm
         Teachers.TopLevel = False
         Teachers.FormBorderStyle = FormBorderStyle.None
         Teachers.Dock = DockStyle.Fill
-        Teachers.DataGridView1.AllowUserToAddRows = False
         TableLayoutPanel1.Controls.Remove(DataGridView1)
         TableLayoutPanel1.Controls.Remove(Button1)
-        TableLayoutPanel1.Controls.Add(Teachers, 0, 1)
+        TableLayoutPanel1.Controls.Add(Teachers, 0, 0)
         TableLayoutPanel1.SetRowSpan(Teachers, 2)
-        MyTable = Teachers.AllLists.MetaGroupTeachers
         Teachers.Show()
     End Sub
 
@@ -57,8 +54,7 @@ Public Class ListForm
     ''' <summary>
     ''' Copies the metagroup's row and its rows of the table from FamilyMaster's lists into Mine,
     ''' where they start unchanged, so that edited and added rows can be told apart. A new row
-    ''' belongs to CT2, has no teacher yet, and runs from the working date to the end of the school
-    ''' year.
+    ''' belongs to CT2 and runs from the working date to the end of the school year.
     ''' </summary>
     Friend Shared Sub CopyIn(CT2 As Integer, Theirs As AllLists, Mine As AllLists, TableName As String)
         Mine.MetagroupSubjects.ImportRow(Theirs.MetagroupSubjects.FindByCT2(CT2))
@@ -68,7 +64,6 @@ Public Class ListForm
         Mine.AcceptChanges()
         With Mine.Tables(TableName).Columns
             .Item("CT2").DefaultValue = CT2
-            If .Contains("CT1") Then .Item("CT1").DefaultValue = 0
             .Item("DayOn").DefaultValue = My.Settings.DayOn
             .Item("DayOff").DefaultValue = FirstDayOfTheYear().AddYears(1).AddDays(-1)
         End With
@@ -90,10 +85,6 @@ Public Class ListForm
                 Theirs.Rows.Add(N)
             End If
         Next
-    End Sub
-
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        MyTable.Rows.Add(MyTable.NewRow)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -26,7 +26,7 @@ Partial Class MetagroupTeachers
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New AssistantPro.BoundDataGridView()
         Me.AllLists = New AssistantPro.AllLists()
         Me.MetaGroupTeachersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Tarif1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -126,6 +126,7 @@ Partial Class MetagroupTeachers
         '
         'CT1DataGridViewTextBoxColumn
         '
+        Me.CT1DataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CT1DataGridViewTextBoxColumn.DataPropertyName = "CT1"
         Me.CT1DataGridViewTextBoxColumn.DataSource = Me.Tarif1BindingSource
         Me.CT1DataGridViewTextBoxColumn.DisplayMember = "FIO"
@@ -174,7 +175,7 @@ Partial Class MetagroupTeachers
 
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Button1 As Button
-    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents DataGridView1 As AssistantPro.BoundDataGridView
     Friend WithEvents MetaGroupTeachersBindingSource As BindingSource
     Friend WithEvents AllLists As AllLists
     Friend WithEvents CF1DataGridViewTextBoxColumn As DataGridViewTextBoxColumn

@@ -44,6 +44,24 @@ Public Class MetaTests
         GetType(Control).GetMethod("On" & EventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New MouseEventArgs(MouseButtons.Left, 1, X, Y, 0)})
     End Sub
 
+    ''' <summary>
+    ''' Types Text into a cell as a user does (a combo cell picks the item with that text); the new
+    ''' row's cell makes a new row. Returns the row's index.
+    ''' </summary>
+    Private Shared Function TypeIn(G As DataGridView, Row As Integer, Column As String, Text As String) As Integer
+        G.CurrentCell = G.Rows(Row).Cells(Column)
+        G.BeginEdit(True)
+        If TypeOf G.EditingControl Is ComboBox Then
+            Dim CB = CType(G.EditingControl, ComboBox)
+            CB.SelectedIndex = CB.FindStringExact(Text)
+        Else
+            G.EditingControl.Text = Text
+        End If
+        G.NotifyCurrentCellDirty(True)
+        G.EndEdit()
+        Return G.CurrentCell.RowIndex
+    End Function
+
     Private Shared Function Tile(FM As FamilyMaster, CT2 As Integer) As MetaGroupControl
         Return FM.Controls("MGC_" & CT2)
     End Function
@@ -111,23 +129,23 @@ Public Class MetaTests
         Using D As New DialogAnswerer(Sub(F)
                                           Dim LF As ListForm = F
                                           Assert.Equal("Математика. Недельная нагрузка", LF.Text)
-                                          LF.DataGridView1.Rows(0).Cells("HDataGridViewTextBoxColumn").Value = 3.5
-                                          LF.Button2.PerformClick()
-                                          LF.DataGridView1.Rows(1).Cells("HDataGridViewTextBoxColumn").Value = 1
-                                          LF.DataGridView1.Rows(1).Cells("DayOnDataGridViewTextBoxColumn").Value = #9/1/2025#
+                                          Dim G As DataGridView = LF.DataGridView1
+                                          TypeIn(G, 0, "HDataGridViewTextBoxColumn", "3")
+                                          Dim R As Integer = TypeIn(G, G.NewRowIndex, "HDataGridViewTextBoxColumn", "1")
+                                          G.Rows(R).Cells("DayOnDataGridViewTextBoxColumn").Value = #9/1/2025#
                                           LF.Button1.PerformClick()
                                       End Sub)
             Mouse(T.Hours, "MouseClick", 5, 5)
         End Using
-        Assert.Equal("3.50", Replace(T.Hours.Text, ",", "."))
-        Assert.Equal({"-123456789:1:2025-09-01", "1:3.5:2024-09-01"},
+        Assert.Equal("3.00", Replace(T.Hours.Text, ",", "."))
+        Assert.Equal({"-123456789:1:2025-09-01", "1:3:2024-09-01"},
                      (From R In FM.AllLists.MetagroupHours Where R.CT2 = 1 Order By R.CFH Select R.CFH & ":" & R.H & ":" & Format(R.DayOn, "yyyy-MM-dd")).ToArray)
         ' Pupils: a new count for the tile.
         Using D As New DialogAnswerer(Sub(F)
                                           Dim LF As ListForm = F
-                                          LF.Button2.PerformClick()
-                                          LF.DataGridView1.Rows(0).Cells("NCDataGridViewTextBoxColumn").Value = 12
-                                          LF.DataGridView1.Rows(0).Cells("NC1DataGridViewTextBoxColumn").Value = 1
+                                          Dim G As DataGridView = LF.DataGridView1
+                                          Dim R As Integer = TypeIn(G, G.NewRowIndex, "NCDataGridViewTextBoxColumn", "12")
+                                          TypeIn(G, R, "NC1DataGridViewTextBoxColumn", "1")
                                           LF.Button1.PerformClick()
                                       End Sub)
             Mouse(T.NC, "MouseClick", 5, 5)
@@ -137,8 +155,7 @@ Public Class MetaTests
         Using D As New DialogAnswerer(Sub(F)
                                           Dim LF As ListForm = F
                                           Dim MT As MetagroupTeachers = LF.Controls.Find("MetagroupTeachers", True).Single
-                                          LF.Button2.PerformClick()
-                                          MT.DataGridView1.Rows(0).Cells("CT1DataGridViewTextBoxColumn").Value = 2
+                                          TypeIn(MT.DataGridView1, MT.DataGridView1.NewRowIndex, "CT1DataGridViewTextBoxColumn", "Петров Пётр Ильич")
                                           MT.Button1.PerformClick()
                                       End Sub)
             Mouse(T.FIO, "MouseClick", 5, 5)
@@ -147,7 +164,7 @@ Public Class MetaTests
         ' Closing without "Сохранить" changes nothing.
         Using D As New DialogAnswerer(Sub(F)
                                           Dim LF As ListForm = F
-                                          LF.Button2.PerformClick()
+                                          TypeIn(LF.DataGridView1, LF.DataGridView1.NewRowIndex, "HDataGridViewTextBoxColumn", "5")
                                           LF.Close()
                                       End Sub)
             Mouse(T.Hours, "MouseClick", 5, 5)
@@ -157,7 +174,7 @@ Public Class MetaTests
     End Sub
 
     <Fact>
-    Public Sub FamilyMasterRemovesAndAddsClassesCountsPupilsAndNeedsTheCurriculumToSave()
+    Public Sub FamilyMasterRemovesAClassRefusesARepeatCountsPupilsAndNeedsTheCurriculumToSave()
         Dim FM As New FamilyMaster
         FM.InitMe(School(), 1)
         FM.Show()
@@ -170,10 +187,12 @@ Public Class MetaTests
         End Using
         Assert.Equal("Всего учеников 25/0/0", FM.Label2.Text)
         Assert.Equal(1, FM.AllLists.FamilyGroups.FindByCG(2).IsDeleted)
-        ' "Добавить класс" takes the first class not in the complex: the removed one comes back.
-        FM.Button6.PerformClick()
-        Assert.Equal("Всего учеников 49/0/0", FM.Label2.Text)
-        Assert.Equal(0, FM.AllLists.FamilyGroups.FindByCG(2).IsDeleted)
+        ' A class already in the list is refused.
+        Using D As New DialogAnswerer()
+            TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", "5А")
+            FM.DataGridView1.CurrentCell = FM.DataGridView1.Rows(0).Cells(0)
+            Assert.Equal({"Нельзя повторять классы"}, D.Messages)
+        End Using
         ' The crossing check needs an open curriculum; without one, nothing is saved.
         Using D As New DialogAnswerer()
             FM.Button1.PerformClick()
@@ -186,13 +205,13 @@ Public Class MetaTests
     ''' <summary>
     ''' Opens one of a tile's lists (its FIO, NC or Hours label) and fills a new period's cells.
     ''' </summary>
-    Private Shared Sub AddPeriod(L As Label, Values As Dictionary(Of String, Object))
+    Private Shared Sub AddPeriod(L As Label, Values As Dictionary(Of String, String))
         Using D As DialogAnswerer = Inner(Of ListForm)(Sub(LF)
                                           Dim MT As MetagroupTeachers = LF.Controls.Find("MetagroupTeachers", True).SingleOrDefault
-                                          LF.Button2.PerformClick()
                                           Dim G As DataGridView = If(IsNothing(MT), LF.DataGridView1, MT.DataGridView1)
+                                          Dim R As Integer = G.NewRowIndex
                                           For Each V In Values
-                                              G.Rows(G.Rows.Count - 1).Cells(V.Key).Value = V.Value
+                                              R = TypeIn(G, R, V.Key, V.Value)
                                           Next
                                           If IsNothing(MT) Then LF.Button1.PerformClick() Else MT.Button1.PerformClick()
                                       End Sub)
@@ -224,8 +243,8 @@ Public Class MetaTests
         CF.Show()
         Using D As New DialogAnswerer(Sub(F)
                                           Dim FM As FamilyMaster = F
-                                          FM.Button6.PerformClick()
-                                          FM.Button6.PerformClick()
+                                          TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", "5А")
+                                          TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", "5Б")
                                           FM.Button2.PerformClick()
                                           FM.Button2.PerformClick()
                                           Dim T1 As MetaGroupControl = Tile(FM, -123456789), T2 As MetaGroupControl = Tile(FM, -123456790)
@@ -251,10 +270,10 @@ Public Class MetaTests
                                                                          End Sub)
                                               Mouse(T2.Hours, "MouseClick", 5, 5)
                                           End Using
-                                          AddPeriod(T1.FIO, New Dictionary(Of String, Object) From {{"CT1DataGridViewTextBoxColumn", 1}})
-                                          AddPeriod(T2.FIO, New Dictionary(Of String, Object) From {{"CT1DataGridViewTextBoxColumn", 2}})
-                                          AddPeriod(T1.NC, New Dictionary(Of String, Object) From {{"NCDataGridViewTextBoxColumn", 25}})
-                                          AddPeriod(T2.NC, New Dictionary(Of String, Object) From {{"NCDataGridViewTextBoxColumn", 24}, {"NC1DataGridViewTextBoxColumn", 1}})
+                                          AddPeriod(T1.FIO, New Dictionary(Of String, String) From {{"CT1DataGridViewTextBoxColumn", "Иванова Анна Петровна"}})
+                                          AddPeriod(T2.FIO, New Dictionary(Of String, String) From {{"CT1DataGridViewTextBoxColumn", "Петров Пётр Ильич"}})
+                                          AddPeriod(T1.NC, New Dictionary(Of String, String) From {{"NCDataGridViewTextBoxColumn", "25"}})
+                                          AddPeriod(T2.NC, New Dictionary(Of String, String) From {{"NCDataGridViewTextBoxColumn", "24"}, {"NC1DataGridViewTextBoxColumn", "1"}})
                                           Using D2 As DialogAnswerer = Inner(Of Form)()
                                               FM.Button1.PerformClick()
                                               Assert.Empty(D2.Messages)
@@ -290,7 +309,7 @@ Public Class MetaTests
         Dim Warning As String = ""
         Using D As New DialogAnswerer(Sub(F)
                                           Dim FM As FamilyMaster = F
-                                          FM.Button6.PerformClick()
+                                          TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", "5В")
                                           Using D2 As DialogAnswerer = Inner(Of Form)()
                                               ' 5Б leaves, and tile 2 goes to the bin.
                                               Dim Row As Integer = (From R As DataGridViewRow In FM.DataGridView1.Rows Where R.Cells("CGDataGridViewTextBoxColumn").Value = 2 Select R.Index).Single
