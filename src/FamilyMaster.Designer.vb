@@ -28,7 +28,7 @@ Partial Class FamilyMaster
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New AssistantPro.BoundDataGridView()
         Me.CGDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.SchoolGroupsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.AllLists = New AssistantPro.AllLists()
@@ -137,6 +137,7 @@ Partial Class FamilyMaster
         '
         'CGDataGridViewTextBoxColumn
         '
+        Me.CGDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.CGDataGridViewTextBoxColumn.DataPropertyName = "CG"
         Me.CGDataGridViewTextBoxColumn.DataSource = Me.SchoolGroupsBindingSource
         Me.CGDataGridViewTextBoxColumn.DisplayMember = "GN"
@@ -317,7 +318,7 @@ Partial Class FamilyMaster
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
-    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents DataGridView1 As AssistantPro.BoundDataGridView
     Friend WithEvents FamilyGroupsBindingSource As BindingSource
     Friend WithEvents AllLists As AllLists
     Friend WithEvents SchoolGroupsBindingSource As BindingSource
