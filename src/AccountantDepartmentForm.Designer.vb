@@ -200,6 +200,7 @@ Partial Class AccountantDepartmentForm
         '
         'HSFlagDataGridViewTextBoxColumn
         '
+        Me.HSFlagDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.HSFlagDataGridViewTextBoxColumn.DataPropertyName = "H_S_Flag"
         Me.HSFlagDataGridViewTextBoxColumn.DataSource = Me.HSFlagSBindingSource
         Me.HSFlagDataGridViewTextBoxColumn.DisplayMember = "H_S_Flag_Text"

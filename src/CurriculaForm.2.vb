@@ -9,6 +9,8 @@ Partial Public Class CurriculaForm
         'цel' - очистить ячейки в базе и т.д. от данных пересекающихся классов
         Dim LFC As Integer() = CrossingFamilies(CGS, CPS, CF) 'Семейства которые пересекаются
         For Each CFK In LFC
+            ' Read before the rows are marked deleted, so it still holds the family's cells.
+            Dim FC As New FamilyClass(CFK, CurDataSet)
             Dim FamKRow As CurDataSet.FamiliesKeyRow = CurDataSet.FamiliesKey.FindByCF(CFK)
             If Not IsNothing(FamKRow) Then
                 ' Rows are flagged with IsDeleted = 1 rather than removed, so they stay in the
@@ -23,7 +25,6 @@ Partial Public Class CurriculaForm
                 Next
             End If
             ' The grid cells are cleared even when no FamiliesKey row was found for the family.
-            Dim FC As New FamilyClass(CFK, CurDataSet)
             ClearAllInFamily(FC)
         Next
     End Sub

@@ -321,13 +321,13 @@ Partial Public Class CurriculaForm
     End Sub
 
     Private Sub TimeSheetInputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TimeSheetInputToolStripMenuItem.Click
-        Process.Start("https://video.example/tutorial-timesheet-input")
+        OpenLink("https://video.example/tutorial-timesheet-input")
     End Sub
     Private Sub SplittingSchoolGroupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SplittingSchoolGroupToolStripMenuItem.Click
-        Process.Start("https://video.example/tutorial-splitting-groups")
+        OpenLink("https://video.example/tutorial-splitting-groups")
     End Sub
     Private Sub MethaComplexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MethaComplexToolStripMenuItem.Click
-        Process.Start("https://video.example/tutorial-meta-groups")
+        OpenLink("https://video.example/tutorial-meta-groups")
     End Sub
 
     Private Sub HoursPerWeekToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HoursPerWeekToolStripMenuItem.Click

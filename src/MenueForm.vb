@@ -183,13 +183,7 @@ Public Class MenueForm
             agM.InitMe()
             agM.ShowDialog()
         ElseIf e.Node.Name = "MyVideo" Then
-            ' Opens the link in the default browser; where none can be started (no browser, or
-            ' no xdg-open under Mono) Process.Start throws, so the link is shown instead.
-            Try
-                Process.Start("https://video.example/instruction")
-            Catch ex As Exception
-                MsgBox("Не удалось открыть ссылку https://video.example/instruction" & Chr(10) & ex.Message, MsgBoxStyle.Exclamation, My.MySettings.Default.ProjectNick)
-            End Try
+            OpenLink("https://video.example/instruction")
         End If
     End Sub
 End Class

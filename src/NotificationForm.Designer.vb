@@ -308,6 +308,7 @@ Partial Class NotificationForm
         '
         'VDataGridViewTextBoxColumn
         '
+        Me.VDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.VDataGridViewTextBoxColumn.DataPropertyName = "V"
         Me.VDataGridViewTextBoxColumn.DataSource = Me.InterfaceFlagBindingSource
         Me.VDataGridViewTextBoxColumn.DisplayMember = "ValueText"

@@ -179,6 +179,7 @@ Partial Class PrintCurricula
         '
         'PartOfCurDataGridViewTextBoxColumn
         '
+        Me.PartOfCurDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.PartOfCurDataGridViewTextBoxColumn.DataPropertyName = "PartOfCur"
         Me.PartOfCurDataGridViewTextBoxColumn.DataSource = Me.PartOfCurriculaBindingSource
         Me.PartOfCurDataGridViewTextBoxColumn.DisplayMember = "PartOfCurText"
@@ -218,6 +219,7 @@ Partial Class PrintCurricula
         '
         'PRDataGridViewTextBoxColumn
         '
+        Me.PRDataGridViewTextBoxColumn.CellTemplate = New AssistantPro.ComboValueCell()
         Me.PRDataGridViewTextBoxColumn.DataPropertyName = "PR"
         Me.PRDataGridViewTextBoxColumn.DataSource = Me.PRTableBindingSource
         Me.PRDataGridViewTextBoxColumn.DisplayMember = "PRName"

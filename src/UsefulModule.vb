@@ -422,6 +422,18 @@ Module UsefulModule
         End If
     End Function
 
+    ''' <summary>
+    ''' Opens the link in the default browser; where none can be started (no browser, or no
+    ''' xdg-open under Mono) Process.Start throws, so the link is shown instead.
+    ''' </summary>
+    Public Sub OpenLink(URL As String)
+        Try
+            Process.Start(URL)
+        Catch ex As Exception
+            MsgBox("Не удалось открыть ссылку " & URL & vbLf & ex.Message, MsgBoxStyle.Exclamation, My.MySettings.Default.ProjectNick)
+        End Try
+    End Sub
+
     Public Function FilterForSchoolGroups() As String
         ' The range Parallel1 to Parallel2 is inclusive. Unlike SchoolGroupFilter, this filter
         ' adds no CY condition.
