@@ -233,8 +233,8 @@ Partial Class SetTeachers
         '
         'FKTimeSheetTeacher1TimeSheetTeacher2BindingSource
         '
-        Me.FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.DataMember = "FK_TimeSheetTeacher1_TimeSheetTeacher2"
         Me.FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.DataSource = Me.TimeSheetTeacher1BindingSource
+        Me.FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.DataMember = "FK_TimeSheetTeacher1_TimeSheetTeacher2"
         '
         'SetTeachers
         '

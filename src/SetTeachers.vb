@@ -69,6 +69,10 @@ Public Class SetTeachers
         CurDataSet.TimeSheetTeacher2.CF1SColumn.DefaultValue = "0"
         CurDataSet.TimeSheetTeacher2.DayOnColumn.DefaultValue = FirstDayOfTheYear()
         CurDataSet.TimeSheetTeacher2.DayOffColumn.DefaultValue = FirstDayOfTheYear.AddYears(1).AddDays(-1)
+        ' Mono's BindingSource finds the periods of the chosen workload only once the workloads
+        ' list is reset, and its grid takes the columns from them only if that happens before it
+        ' is shown.
+        TimeSheetTeacher1BindingSource.ResetBindings(False)
 
     End Sub
 
@@ -149,9 +153,15 @@ Public Class SetTeachers
             ChTeach.ShowDialog()
             ' ChoosedCT1 = 0 means no teacher was picked, and the row is left unchanged.
             If ChTeach.ChoosedCT1 <> 0 Then
-                DataGridView2.Rows(e.RowIndex).Cells("CT1DataGridViewTextBoxColumn").Value = ChTeach.ChoosedCT1
-                DataGridView2.Rows(e.RowIndex).Cells("FIODataGridViewTextBoxColumn").Value = ChTeach.MyFIO
+                ' The bound row takes the teacher: under Mono a value set in a cell of the row just
+                ' added does not reach the data row.
+                Dim RV As DataRowView = DataGridView2.Rows(e.RowIndex).DataBoundItem
+                If IsNothing(RV) Then RV = FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.AddNew()
+                RV("CT1") = ChTeach.ChoosedCT1
+                RV("FIO") = ChTeach.MyFIO
+                RV.EndEdit()
                 FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.EndEdit()
+                DropRowsWithoutTeacher()
             End If
         ElseIf CurNameColumn = "DayOnDataGridViewTextBoxColumn" Or CurNameColumn = "DayOffDataGridViewTextBoxColumn" Then
             ' The date cells are read-only, so dates can only be edited through DayOnForm, and
@@ -199,9 +209,21 @@ Public Class SetTeachers
         End If
     End Sub
 
+    ''' <summary>
+    ''' A period with no teacher is only the grid's row for new input. Mono's grid adds such
+    ''' rows to the table when that row is entered; they are dropped.
+    ''' </summary>
+    Private Sub DropRowsWithoutTeacher()
+        For Each R As DataRow In CurDataSet.TimeSheetTeacher2.Select("CT1 =0")
+            R.Delete()
+        Next
+        FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.ResetBindings(False)
+    End Sub
+
     Private Function AllIsCorrect()
         Button1.Select()
         FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.EndEdit()
+        DropRowsWithoutTeacher()
 
         ' Overlaps are checked for every workload first and always block saving; gaps are checked
         ' afterwards and only ask for confirmation.
