@@ -28,6 +28,7 @@ Partial Class SetTeachers
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.CPSDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.GroupsDescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -57,6 +58,7 @@ Partial Class SetTeachers
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 300.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.Button1, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.Button2, 3, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Button3, 2, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.DataGridView1, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.DataGridView2, 2, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
@@ -94,6 +96,18 @@ Partial Class SetTeachers
         Me.Button2.TabIndex = 1
         Me.Button2.Text = "Сохранить и закрыть"
         Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Button3.Location = New System.Drawing.Point(464, 629)
+        Me.Button3.Margin = New System.Windows.Forms.Padding(0)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(294, 40)
+        Me.Button3.TabIndex = 4
+        Me.Button3.Text = "Добавить учителя"
+        Me.Button3.UseVisualStyleBackColor = True
         '
         'DataGridView1
         '
@@ -161,6 +175,7 @@ Partial Class SetTeachers
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AllowUserToDeleteRows = False
         Me.DataGridView2.AllowUserToResizeColumns = False
         Me.DataGridView2.AllowUserToResizeRows = False
@@ -258,6 +273,7 @@ Partial Class SetTeachers
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
     Friend WithEvents DataGridView1 As DataGridView
     Friend WithEvents CPSDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents GroupsDescriptionDataGridViewTextBoxColumn As DataGridViewTextBoxColumn

@@ -63,8 +63,8 @@ Public Class SetTeachers
                 End If
             Next
         Next
-        ' These defaults apply only to rows added after loading, such as ones typed into the
-        ' grid's new row. DayOff is one year after DayOn minus one day, so a new range spans
+        ' These defaults apply only to rows added after loading, such as those added by
+        ' "Добавить учителя". DayOff is one year after DayOn minus one day, so a new range spans
         ' exactly one year inclusive.
         CurDataSet.TimeSheetTeacher2.CF1SColumn.DefaultValue = "0"
         CurDataSet.TimeSheetTeacher2.DayOnColumn.DefaultValue = FirstDayOfTheYear()
@@ -153,15 +153,9 @@ Public Class SetTeachers
             ChTeach.ShowDialog()
             ' ChoosedCT1 = 0 means no teacher was picked, and the row is left unchanged.
             If ChTeach.ChoosedCT1 <> 0 Then
-                ' The bound row takes the teacher: under Mono a value set in a cell of the row just
-                ' added does not reach the data row.
-                Dim RV As DataRowView = DataGridView2.Rows(e.RowIndex).DataBoundItem
-                If IsNothing(RV) Then RV = FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.AddNew()
-                RV("CT1") = ChTeach.ChoosedCT1
-                RV("FIO") = ChTeach.MyFIO
-                RV.EndEdit()
+                DataGridView2.Rows(e.RowIndex).Cells("CT1DataGridViewTextBoxColumn").Value = ChTeach.ChoosedCT1
+                DataGridView2.Rows(e.RowIndex).Cells("FIODataGridViewTextBoxColumn").Value = ChTeach.MyFIO
                 FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.EndEdit()
-                DropRowsWithoutTeacher()
             End If
         ElseIf CurNameColumn = "DayOnDataGridViewTextBoxColumn" Or CurNameColumn = "DayOffDataGridViewTextBoxColumn" Then
             ' The date cells are read-only, so dates can only be edited through DayOnForm, and
@@ -201,6 +195,23 @@ Public Class SetTeachers
         End If
     End Sub
 
+    ''' <summary>
+    ''' A new period of the chosen workload, with the teacher picked and the whole year; the grid has
+    ''' no row for new input, as Mono's grid writes that row over the others when it is entered.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If IsNothing(TimeSheetTeacher1BindingSource.Current) Then Exit Sub
+        Dim ChTeach As New ChooseATeacher()
+        ChTeach.ShowDialog()
+        If ChTeach.ChoosedCT1 <> 0 Then
+            Dim TS = CurDataSet.TimeSheetTeacher2.NewTimeSheetTeacher2Row
+            TS.CPS = TimeSheetTeacher1BindingSource.Current("CPS")
+            TS.CT1 = ChTeach.ChoosedCT1
+            TS.FIO = ChTeach.MyFIO
+            CurDataSet.TimeSheetTeacher2.Rows.Add(TS)
+        End If
+    End Sub
+
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If AllIsCorrect() Then
             ' UseMe becomes True only through this path; closing with Button1 leaves it False.
@@ -209,21 +220,9 @@ Public Class SetTeachers
         End If
     End Sub
 
-    ''' <summary>
-    ''' A period with no teacher is only the grid's row for new input. Mono's grid adds such
-    ''' rows to the table when that row is entered; they are dropped.
-    ''' </summary>
-    Private Sub DropRowsWithoutTeacher()
-        For Each R As DataRow In CurDataSet.TimeSheetTeacher2.Select("CT1 =0")
-            R.Delete()
-        Next
-        FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.ResetBindings(False)
-    End Sub
-
     Private Function AllIsCorrect()
         Button1.Select()
         FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.EndEdit()
-        DropRowsWithoutTeacher()
 
         ' Overlaps are checked for every workload first and always block saving; gaps are checked
         ' afterwards and only ask for confirmation.
