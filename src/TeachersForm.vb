@@ -35,9 +35,15 @@ Public Class TeachersForm
         DataGridView1.Columns("Subject").Width = 200
         DataGridView1.Columns("FIO").Width = 250
         DataGridView1.Columns("TotalH").Width = 100
-        Dim Groups() As CurDataSet.SchoolGroupsRow = CDS.SchoolGroups.Select(SchoolGroupFilter(), "P, GN")
+        ' The classes of the curriculum grid, named as it names them.
+        Dim Groups() As CurDataSet.SchoolGroupsRow = CDS.SchoolGroups.Select(SchoolGroupFilter(), "P, GN, TOG")
         For Each G As CurDataSet.SchoolGroupsRow In Groups
-            DataGridView1.Columns.Add("CG_" & G.CG, G.GN)
+            Dim Name As String = G.GN
+            If G.TOG = 2 Then
+                Dim Halves As Integer() = CDS.SchoolGroups.Select("TOG =2 AND GN ='" & G.GN & "'", "CG").Select(Function(X) CType(X, CurDataSet.SchoolGroupsRow).CG).ToArray
+                Name &= "H" & If(Halves.Length > 1, (Array.IndexOf(Halves, G.CG) + 1).ToString, "")
+            End If
+            DataGridView1.Columns.Add("CG_" & G.CG, Name)
             DataGridView1.Columns("CG_" & G.CG).Width = 55
         Next
         For Each C As DataGridViewColumn In DataGridView1.Columns
