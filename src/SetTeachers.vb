@@ -63,12 +63,16 @@ Public Class SetTeachers
                 End If
             Next
         Next
-        ' These defaults apply only to rows added after loading, such as ones typed into the
-        ' grid's new row. DayOff is one year after DayOn minus one day, so a new range spans
+        ' These defaults apply only to rows added after loading, such as those added by
+        ' "Добавить учителя". DayOff is one year after DayOn minus one day, so a new range spans
         ' exactly one year inclusive.
         CurDataSet.TimeSheetTeacher2.CF1SColumn.DefaultValue = "0"
         CurDataSet.TimeSheetTeacher2.DayOnColumn.DefaultValue = FirstDayOfTheYear()
         CurDataSet.TimeSheetTeacher2.DayOffColumn.DefaultValue = FirstDayOfTheYear.AddYears(1).AddDays(-1)
+        ' Mono's BindingSource finds the periods of the chosen workload only once the workloads
+        ' list is reset, and its grid takes the columns from them only if that happens before it
+        ' is shown.
+        TimeSheetTeacher1BindingSource.ResetBindings(False)
 
     End Sub
 
@@ -188,6 +192,23 @@ Public Class SetTeachers
                 Button1.Select()
                 FKTimeSheetTeacher1TimeSheetTeacher2BindingSource.EndEdit()
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A new period of the chosen workload, with the teacher picked and the whole year; the grid has
+    ''' no row for new input, as Mono's grid writes that row over the others when it is entered.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If IsNothing(TimeSheetTeacher1BindingSource.Current) Then Exit Sub
+        Dim ChTeach As New ChooseATeacher()
+        ChTeach.ShowDialog()
+        If ChTeach.ChoosedCT1 <> 0 Then
+            Dim TS = CurDataSet.TimeSheetTeacher2.NewTimeSheetTeacher2Row
+            TS.CPS = TimeSheetTeacher1BindingSource.Current("CPS")
+            TS.CT1 = ChTeach.ChoosedCT1
+            TS.FIO = ChTeach.MyFIO
+            CurDataSet.TimeSheetTeacher2.Rows.Add(TS)
         End If
     End Sub
 
