@@ -40,11 +40,11 @@ Partial Public Class CurDataSet
         Me.Tables.Add(New AllUsersDataTable())
         Me.Tables.Add(New AllSchoolsDataTable())
         Me.Tables.Add(New SchoolsActivitiesDataTable())
-        Me.Relations.Add(New Global.System.Data.DataRelation("FK_FamiliesKey_Families", Me.FamiliesKey.CFColumn, Me.Families.CFColumn))
-        Me.Relations.Add(New Global.System.Data.DataRelation("FK_FamiliesKey_FamilyTimesheet", Me.FamiliesKey.CFColumn, Me.FamilyTimesheet.CFColumn))
-        Me.Relations.Add(New Global.System.Data.DataRelation("FK_FamilyTimesheet_Family_H", Me.FamilyTimesheet.CT2Column, Me.Family_H.CT2Column))
-        Me.Relations.Add(New Global.System.Data.DataRelation("FK_FamilyTimesheet_family_ct1", Me.FamilyTimesheet.CT2Column, Me.family_ct1.CT2Column))
-        Me.Relations.Add(New Global.System.Data.DataRelation("FK_TimeSheetTeacher1_TimeSheetTeacher2", Me.TimeSheetTeacher1.CPSColumn, Me.TimeSheetTeacher2.CPSColumn))
+        Me.Relations.Add("FK_FamiliesKey_Families", Me.FamiliesKey.Columns("CF"), Me.Families.Columns("CF"))
+        Me.Relations.Add("FK_FamiliesKey_FamilyTimesheet", Me.FamiliesKey.Columns("CF"), Me.FamilyTimesheet.Columns("CF"))
+        Me.Relations.Add("FK_FamilyTimesheet_Family_H", Me.FamilyTimesheet.Columns("CT2"), Me.Family_H.Columns("CT2"))
+        Me.Relations.Add("FK_FamilyTimesheet_family_ct1", Me.FamilyTimesheet.Columns("CT2"), Me.family_ct1.Columns("CT2"))
+        Me.Relations.Add("FK_TimeSheetTeacher1_TimeSheetTeacher2", Me.TimeSheetTeacher1.Columns("CPS"), Me.TimeSheetTeacher2.Columns("CPS"))
         For Each Rel As Global.System.Data.DataRelation In Me.Relations
             Rel.ChildKeyConstraint.UpdateRule = Global.System.Data.Rule.Cascade
             Rel.ChildKeyConstraint.DeleteRule = Global.System.Data.Rule.Cascade
@@ -301,24 +301,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property GNOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("GNOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property NickColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("Nick")
-            End Get
-        End Property
-
-        Public ReadOnly Property NickOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NickOld")
-            End Get
-        End Property
-
         Public ReadOnly Property TOGColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("TOG")
@@ -364,30 +346,6 @@ Partial Public Class CurDataSet
         Public ReadOnly Property CT1Column() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("CT1")
-            End Get
-        End Property
-
-        Public ReadOnly Property NCOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NCOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property NC1OldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NC1Old")
-            End Get
-        End Property
-
-        Public ReadOnly Property NC2OldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NC2Old")
-            End Get
-        End Property
-
-        Public ReadOnly Property CT1OldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("CT1Old")
             End Get
         End Property
 
@@ -446,10 +404,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsGNOldNull() As Boolean
-            Return Me.IsNull("GNOld")
-        End Function
-
         Public Property Nick() As String
             Get
                 Return CType(Me("Nick"), String)
@@ -471,10 +425,6 @@ Partial Public Class CurDataSet
                 Me("NickOld") = value
             End Set
         End Property
-
-        Public Function IsNickOldNull() As Boolean
-            Return Me.IsNull("NickOld")
-        End Function
 
         Public Property TOG() As Integer
             Get
@@ -646,10 +596,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public Function NewschoolGroupnosRow() As schoolGroupnosRow
-            Return CType(Me.NewRow(), schoolGroupnosRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New schoolGroupnosRow(builder)
         End Function
@@ -751,10 +697,6 @@ Partial Public Class CurDataSet
                 Return Me.Columns("DayOn")
             End Get
         End Property
-
-        Public Function NewKlRukRow() As KlRukRow
-            Return CType(Me.NewRow(), KlRukRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New KlRukRow(builder)
@@ -866,24 +808,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property FIOOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("FIOOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOnOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOnOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOffOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOffOld")
-            End Get
-        End Property
-
         Public Function NewTarif1Row() As Tarif1Row
             Return CType(Me.NewRow(), Tarif1Row)
         End Function
@@ -975,10 +899,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsDayOnOldNull() As Boolean
-            Return Me.IsNull("DayOnOld")
-        End Function
-
         Public Property DayOffOld() As Date
             Get
                 Return CType(Me("DayOffOld"), Date)
@@ -987,10 +907,6 @@ Partial Public Class CurDataSet
                 Me("DayOffOld") = value
             End Set
         End Property
-
-        Public Function IsDayOffOldNull() As Boolean
-            Return Me.IsNull("DayOffOld")
-        End Function
     End Class
 
     Partial Public Class ListOfTeachersDataTable
@@ -1024,10 +940,6 @@ Partial Public Class CurDataSet
                 Return Me.Columns("FIO")
             End Get
         End Property
-
-        Public Function NewListOfTeachersRow() As ListOfTeachersRow
-            Return CType(Me.NewRow(), ListOfTeachersRow)
-        End Function
 
         Public Function FindByCT1(ByVal CT1 As Integer) As ListOfTeachersRow
             Return CType(Me.Rows.Find(New Object() {CT1}), ListOfTeachersRow)
@@ -1118,36 +1030,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property FullNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("FullName")
-            End Get
-        End Property
-
-        Public ReadOnly Property ShortNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ShortName")
-            End Get
-        End Property
-
-        Public ReadOnly Property FullNameOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("FullNameOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property ShortNameOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ShortNameOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property RColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("R")
-            End Get
-        End Property
-
         Public ReadOnly Property GColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("G")
@@ -1157,12 +1039,6 @@ Partial Public Class CurDataSet
         Public ReadOnly Property BColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("B")
-            End Get
-        End Property
-
-        Public ReadOnly Property RGBColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("RGB")
             End Get
         End Property
 
@@ -1226,10 +1102,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsFullNameOldNull() As Boolean
-            Return Me.IsNull("FullNameOld")
-        End Function
-
         Public Property ShortNameOld() As String
             Get
                 Return CType(Me("ShortNameOld"), String)
@@ -1238,10 +1110,6 @@ Partial Public Class CurDataSet
                 Me("ShortNameOld") = value
             End Set
         End Property
-
-        Public Function IsShortNameOldNull() As Boolean
-            Return Me.IsNull("ShortNameOld")
-        End Function
 
         Public Property R() As Integer
             Get
@@ -1278,10 +1146,6 @@ Partial Public Class CurDataSet
                 Me("RGB") = value
             End Set
         End Property
-
-        Public Function IsRGBNull() As Boolean
-            Return Me.IsNull("RGB")
-        End Function
     End Class
 
     Partial Public Class SPForSGDataTable
@@ -1309,16 +1173,6 @@ Partial Public Class CurDataSet
                 Return Me.Columns("CSP")
             End Get
         End Property
-
-        Public ReadOnly Property ShortNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ShortName")
-            End Get
-        End Property
-
-        Public Function NewSPForSGRow() As SPForSGRow
-            Return CType(Me.NewRow(), SPForSGRow)
-        End Function
 
         Public Function FindByCSP(ByVal CSP As Integer) As SPForSGRow
             Return CType(Me.Rows.Find(New Object() {CSP}), SPForSGRow)
@@ -1385,16 +1239,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property ParTextColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ParText")
-            End Get
-        End Property
-
-        Public Function NewParallelesRow() As ParallelesRow
-            Return CType(Me.NewRow(), ParallelesRow)
-        End Function
-
         Public Function FindByCP(ByVal CP As Integer) As ParallelesRow
             Return CType(Me.Rows.Find(New Object() {CP}), ParallelesRow)
         End Function
@@ -1454,26 +1298,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property CodeValueColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("CodeValue")
-            End Get
-        End Property
-
-        Public ReadOnly Property ValueTextColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ValueText")
-            End Get
-        End Property
-
-        Public Function NewInterfaceFlagRow() As InterfaceFlagRow
-            Return CType(Me.NewRow(), InterfaceFlagRow)
-        End Function
-
-        Public Function FindByCodeValue(ByVal CodeValue As Integer) As InterfaceFlagRow
-            Return CType(Me.Rows.Find(New Object() {CodeValue}), InterfaceFlagRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New InterfaceFlagRow(builder)
         End Function
@@ -1528,26 +1352,6 @@ Partial Public Class CurDataSet
                 Return CType(Me.Rows(index), InterfaceFlag1Row)
             End Get
         End Property
-
-        Public ReadOnly Property CodeValueColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("CodeValue")
-            End Get
-        End Property
-
-        Public ReadOnly Property ValueTextColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("ValueText")
-            End Get
-        End Property
-
-        Public Function NewInterfaceFlag1Row() As InterfaceFlag1Row
-            Return CType(Me.NewRow(), InterfaceFlag1Row)
-        End Function
-
-        Public Function FindByCodeValue(ByVal CodeValue As Integer) As InterfaceFlag1Row
-            Return CType(Me.Rows.Find(New Object() {CodeValue}), InterfaceFlag1Row)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New InterfaceFlag1Row(builder)
@@ -1604,26 +1408,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property PR1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR1")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR1NameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR1Name")
-            End Get
-        End Property
-
-        Public Function NewPR1SubjectRow() As PR1SubjectRow
-            Return CType(Me.NewRow(), PR1SubjectRow)
-        End Function
-
-        Public Function FindByPR1(ByVal PR1 As Integer) As PR1SubjectRow
-            Return CType(Me.Rows.Find(New Object() {PR1}), PR1SubjectRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PR1SubjectRow(builder)
         End Function
@@ -1679,26 +1463,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property PR5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR5")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR5NameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR5Name")
-            End Get
-        End Property
-
-        Public Function NewPR5SubjectRow() As PR5SubjectRow
-            Return CType(Me.NewRow(), PR5SubjectRow)
-        End Function
-
-        Public Function FindByPR5(ByVal PR5 As Integer) As PR5SubjectRow
-            Return CType(Me.Rows.Find(New Object() {PR5}), PR5SubjectRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PR5SubjectRow(builder)
         End Function
@@ -1753,26 +1517,6 @@ Partial Public Class CurDataSet
                 Return CType(Me.Rows(index), PR10SubjectRow)
             End Get
         End Property
-
-        Public ReadOnly Property PR10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR10")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR10NameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR10Name")
-            End Get
-        End Property
-
-        Public Function NewPR10SubjectRow() As PR10SubjectRow
-            Return CType(Me.NewRow(), PR10SubjectRow)
-        End Function
-
-        Public Function FindByPR10(ByVal PR10 As Integer) As PR10SubjectRow
-            Return CType(Me.Rows.Find(New Object() {PR10}), PR10SubjectRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PR10SubjectRow(builder)
@@ -1952,96 +1696,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property PriColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("Pri")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL1")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL2")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL3")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL4")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL5")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL6Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL6")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL7Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL7")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL8Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL8")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL9Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL9")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL10")
-            End Get
-        End Property
-
-        Public ReadOnly Property KL11Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("KL11")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR1")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR5")
-            End Get
-        End Property
-
-        Public ReadOnly Property PR10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("PR10")
-            End Get
-        End Property
-
         Public ReadOnly Property PartOfCurColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("PartOfCur")
@@ -2051,84 +1705,6 @@ Partial Public Class CurDataSet
         Public ReadOnly Property H_S_FlagColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("H_S_Flag")
-            End Get
-        End Property
-
-        Public ReadOnly Property IsNewSubjectColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("IsNewSubject")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLDPriColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLDPri")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD1")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD2")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD3")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD4")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD5")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD6Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD6")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD7Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD7")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD8Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD8")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD9Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD9")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD10")
-            End Get
-        End Property
-
-        Public ReadOnly Property OLD11Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OLD11")
             End Get
         End Property
 
@@ -2891,18 +2467,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property DayOnOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOnOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOffOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOffOld")
-            End Get
-        End Property
-
         Public Function NewFamily_HRow() As Family_HRow
             Return CType(Me.NewRow(), Family_HRow)
         End Function
@@ -2981,10 +2545,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsDayOnOldNull() As Boolean
-            Return Me.IsNull("DayOnOld")
-        End Function
-
         Public Property DayOffOld() As Date
             Get
                 Return CType(Me("DayOffOld"), Date)
@@ -2993,10 +2553,6 @@ Partial Public Class CurDataSet
                 Me("DayOffOld") = value
             End Set
         End Property
-
-        Public Function IsDayOffOldNull() As Boolean
-            Return Me.IsNull("DayOffOld")
-        End Function
 
         Public ReadOnly Property FamilyTimesheetRow() As FamilyTimesheetRow
             Get
@@ -3068,18 +2624,6 @@ Partial Public Class CurDataSet
         Public ReadOnly Property DayOffColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("DayOff")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOnOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOnOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOffOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOffOld")
             End Get
         End Property
 
@@ -3161,10 +2705,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsDayOnOldNull() As Boolean
-            Return Me.IsNull("DayOnOld")
-        End Function
-
         Public Property DayOffOld() As Date
             Get
                 Return CType(Me("DayOffOld"), Date)
@@ -3173,10 +2713,6 @@ Partial Public Class CurDataSet
                 Me("DayOffOld") = value
             End Set
         End Property
-
-        Public Function IsDayOffOldNull() As Boolean
-            Return Me.IsNull("DayOffOld")
-        End Function
 
         Public ReadOnly Property FamilyTimesheetRow() As FamilyTimesheetRow
             Get
@@ -3284,36 +2820,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property DayOnOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOnOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property DayOffOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("DayOffOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property NCOldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NCOld")
-            End Get
-        End Property
-
-        Public ReadOnly Property NC1OldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NC1Old")
-            End Get
-        End Property
-
-        Public ReadOnly Property NC2OldColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("NC2Old")
-            End Get
-        End Property
-
         Public Function Newfamily_ncRow() As family_ncRow
             Return CType(Me.NewRow(), family_ncRow)
         End Function
@@ -3410,10 +2916,6 @@ Partial Public Class CurDataSet
             End Set
         End Property
 
-        Public Function IsDayOnOldNull() As Boolean
-            Return Me.IsNull("DayOnOld")
-        End Function
-
         Public Property DayOffOld() As Date
             Get
                 Return CType(Me("DayOffOld"), Date)
@@ -3422,10 +2924,6 @@ Partial Public Class CurDataSet
                 Me("DayOffOld") = value
             End Set
         End Property
-
-        Public Function IsDayOffOldNull() As Boolean
-            Return Me.IsNull("DayOffOld")
-        End Function
 
         Public Property NCOld() As Integer
             Get
@@ -3474,26 +2972,6 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property CPSColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("CPS")
-            End Get
-        End Property
-
-        Public ReadOnly Property GroupsDescriptionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("GroupsDescription")
-            End Get
-        End Property
-
-        Public Function NewTimeSheetTeacher1Row() As TimeSheetTeacher1Row
-            Return CType(Me.NewRow(), TimeSheetTeacher1Row)
-        End Function
-
-        Public Function FindByCPS(ByVal CPS As String) As TimeSheetTeacher1Row
-            Return CType(Me.Rows.Find(New Object() {CPS}), TimeSheetTeacher1Row)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New TimeSheetTeacher1Row(builder)
         End Function
@@ -3527,10 +3005,6 @@ Partial Public Class CurDataSet
                 Me("GroupsDescription") = value
             End Set
         End Property
-
-        Public Function IsGroupsDescriptionNull() As Boolean
-            Return Me.IsNull("GroupsDescription")
-        End Function
     End Class
 
     Partial Public Class TimeSheetTeacher2DataTable
@@ -3560,12 +3034,6 @@ Partial Public Class CurDataSet
         Default Public ReadOnly Property Item(ByVal index As Integer) As TimeSheetTeacher2Row
             Get
                 Return CType(Me.Rows(index), TimeSheetTeacher2Row)
-            End Get
-        End Property
-
-        Public ReadOnly Property CPSColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("CPS")
             End Get
         End Property
 
@@ -3676,16 +3144,6 @@ Partial Public Class CurDataSet
                 Me("CF1S") = value
             End Set
         End Property
-
-        Public Function IsCF1SNull() As Boolean
-            Return Me.IsNull("CF1S")
-        End Function
-
-        Public ReadOnly Property TimeSheetTeacher1Row() As TimeSheetTeacher1Row
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_TimeSheetTeacher1_TimeSheetTeacher2")), TimeSheetTeacher1Row)
-            End Get
-        End Property
     End Class
 
     Partial Public Class NotificationBotDataTable
@@ -3719,39 +3177,11 @@ Partial Public Class CurDataSet
             End Get
         End Property
 
-        Public ReadOnly Property RIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("RID")
-            End Get
-        End Property
-
         Public ReadOnly Property BColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.Columns("B")
             End Get
         End Property
-
-        Public ReadOnly Property BotTextColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("BotText")
-            End Get
-        End Property
-
-        Public ReadOnly Property VColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("V")
-            End Get
-        End Property
-
-        Public ReadOnly Property OldVColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("OldV")
-            End Get
-        End Property
-
-        Public Function NewNotificationBotRow() As NotificationBotRow
-            Return CType(Me.NewRow(), NotificationBotRow)
-        End Function
 
         Public Function FindByB(ByVal B As Integer) As NotificationBotRow
             Return CType(Me.Rows.Find(New Object() {B}), NotificationBotRow)
@@ -3799,10 +3229,6 @@ Partial Public Class CurDataSet
                 Me("BotText") = value
             End Set
         End Property
-
-        Public Function IsBotTextNull() As Boolean
-            Return Me.IsNull("BotText")
-        End Function
 
         Public Property V() As Integer
             Get
@@ -3885,10 +3311,6 @@ Partial Public Class CurDataSet
                 Return Me.Columns("DayOn")
             End Get
         End Property
-
-        Public Function NewTheShoolRow() As TheShoolRow
-            Return CType(Me.NewRow(), TheShoolRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New TheShoolRow(builder)
@@ -4218,34 +3640,6 @@ Partial Public Class CurDataSet
                 Return Me.Columns("CS")
             End Get
         End Property
-
-        Public ReadOnly Property Tarif1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("Tarif1")
-            End Get
-        End Property
-
-        Public ReadOnly Property SchoolGroupsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("SchoolGroups")
-            End Get
-        End Property
-
-        Public ReadOnly Property FamiliesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("Families")
-            End Get
-        End Property
-
-        Public ReadOnly Property FamilyTimesheetColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.Columns("FamilyTimesheet")
-            End Get
-        End Property
-
-        Public Function NewSchoolsActivitiesRow() As SchoolsActivitiesRow
-            Return CType(Me.NewRow(), SchoolsActivitiesRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SchoolsActivitiesRow(builder)

@@ -394,12 +394,24 @@ Partial Public Class CurriculaForm
                         If Not OldCT1 = 0 Then
                             'То что должно выполняться постоянно.
                             CurDataSet.family_ct1.FindByCF1(OldCT1).DayOff = CDate(RS(CS)("DayOn")).AddDays(-1) ' Меняем дату окончания группы на день до сегодня
+                            CurDataSet.family_ct1.FindByCF1(OldCT1).CT1 = OldCT2
                             ' OldCT1 is a family_ct1 key (CF1) and OldCT2 is the CT1 value to
                             ' link. OldDayOn is where the pending period starts.
                             OldCT1 = NewCT1(CT)
                             OldCT2 = NewCT2(CT)
                             OldDayOn = RS(CS)("DayOn")
                         Else
+                            ' A pending new period is written before the next one starts.
+                            If Not OldCT2 = 0 Then
+                                Dim Rt1 As CurDataSet.family_ct1Row = CurDataSet.family_ct1.Newfamily_ct1Row
+                                Rt1.CT2 = CurCT
+                                Rt1.CT1 = OldCT2
+                                Rt1.DayOn = OldDayOn
+                                Rt1.DayOff = CDate(RS(CS)("DayOn")).AddDays(-1)
+                                Rt1.DayOnOld = New Date(1863, 1, 28)
+                                Rt1.DayOffOld = New Date(1863, 1, 28)
+                                CurDataSet.family_ct1.Rows.Add(Rt1)
+                            End If
                             OldCT1 = NewCT1(CT)
                             OldCT2 = NewCT2(CT)
                             OldDayOn = RS(CS)("DayOn")

@@ -262,4 +262,24 @@ Public Class TeachersTests
         Assert.Equal("2 2024-09-01 2025-08-31", Periods(1))
         Assert.Equal("2 2024-09-01 2025-08-31", Periods(2))
     End Sub
+    <Fact>
+    Public Sub EveryPeriodOfTheYearsTableIsKeptWhenAnotherFollows()
+        SeedSchool()
+        ' 5А Математика: its period gets Петров, then Иванова from 01.01; 5Б: Иванова, then Петров.
+        Dim Table As New DataTable
+        For Each C In {"DayOn", "CF1S", "CT1S", "CT2_1", "CT2_2"}
+            Table.Columns.Add(C, If(C = "DayOn", GetType(Date), GetType(String)))
+        Next
+        Table.Rows.Add(#9/1/2024#, "1:0", "2:1")
+        Table.Rows.Add(#1/1/2025#, "0:0", "1:2")
+        Dim F = OpenCurriculaForm()
+        Try
+            F.GetDataFromTeachersTimeSheetDataTable(Table)
+            F.Button2.PerformClick()
+        Finally
+            F.Dispose()
+        End Try
+        Assert.Equal("2 2024-09-01 2024-12-31; 1 2025-01-01 2025-08-31", Periods(1))
+        Assert.Equal("1 2024-09-01 2024-12-31; 2 2025-01-01 2025-08-31", Periods(2))
+    End Sub
 End Class

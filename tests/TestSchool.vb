@@ -7,8 +7,7 @@ Imports Npgsql
 ''' </summary>
 Public Module TestSchool
     Private Function ConnectionString() As String
-        Dim s = Global.AssistantPro.My.MySettings.Default
-        Return "Server=" & s.DBServer & ";Port=5432;Database=curricula_db;User ID=curricula_user;Password=" & s.DBPassword
+        Return Global.AssistantPro.PostgreConnection()
     End Function
 
     ''' <summary>The program's settings.</summary>
