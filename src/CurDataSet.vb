@@ -414,7 +414,7 @@ Partial Class CurDataSet
         Public Sub SetMe()
             ReadTable(Me, "SELECT rid, b, bottext, v, v FROM notificationbottom WHERE cs = @cs;", {"RID", "B", "BotText", "V", "OldV"})
             Dim Texts As String() = {"Строка о нагрузке на учебный год", "Строка о нагрузке", "Строка об ознакомлении", "Строка о согласии",
-                                     "Строка о возражениях", "Строка о дате", "Подписант от лица школы", "Строка о подписи учителя"}
+                                     "Строка о возражениях", "Строка о дате", "Подписант от лица школы", "Строка о классном руководстве"}
             For B As Integer = 1 To 8
                 If IsNothing(FindByB(B)) Then Rows.Add(0, B, Texts(B - 1), 1, 1)
             Next
