@@ -264,13 +264,7 @@ Partial Public Class CurriculaForm
                 SetSortOfSubjects()
                 ' The repaint follows the current highlight mode, so changing the sort keeps the
                 ' highlighting.
-                If ShowNoTeacherTimesheet Then
-                    ShowTeachers()
-                ElseIf ShowNoStudentTimeSheet Then
-                    ShowStudents()
-                Else
-                    InitialCPSPaint()
-                End If
+                PaintInCurrentMode()
             End If
         End If
     End Sub
@@ -347,13 +341,7 @@ Partial Public Class CurriculaForm
             frm.InitMe(CPS) 'LC2 - класс глобальный
             frm.ShowDialog()
             ' The grid is repainted after the dialog closes, keeping the current highlight mode.
-            If ShowNoTeacherTimesheet Then
-                ShowTeachers()
-            ElseIf ShowNoStudentTimeSheet Then
-                ShowStudents()
-            Else
-                InitialCPSPaint()
-            End If
+            PaintInCurrentMode()
         Else
             Dim SS As String = "Дорогой пользователь!"
             SS = SS & vbLf & vbLf & "Выделите мышкой один или несколько предметов, пожалуйста."
