@@ -20,14 +20,6 @@ Public Class CurriculaTests
              "INSERT INTO family_ct1 (ct2, ct1, dayon, dayoff) VALUES (1, 1, '2024-09-01', '2025-08-31');")
     End Sub
 
-    Private Shared Function OpenForm() As CurriculaForm
-        Dim F As New CurriculaForm
-        F.InitMe()
-        F.Show()
-        Application.DoEvents()
-        Return F
-    End Function
-
     Private Shared Function GridRow(F As CurriculaForm, CP As Integer) As DataGridViewRow
         Return F.CurriculaDataGridView.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(R) CInt(R.Cells("CP").Value) = CP)
     End Function
@@ -59,7 +51,7 @@ Public Class CurriculaTests
     <Fact>
     Public Sub GridIsBuiltFromSavedFamilies()
         SeedSchool()
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             Assert.Equal({"CG_1", "CG_2", "CG_3"}, ColumnNames(F))
             Assert.Equal("5А", F.CurriculaDataGridView.Columns("CG_1").HeaderText)
@@ -85,7 +77,7 @@ Public Class CurriculaTests
              "INSERT INTO familytimesheet (cf, cp) VALUES (2, 1);",
              "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (2, 4, '2024-09-01', '2025-08-31');",
              "INSERT INTO default_cur (cs, cp, pri) VALUES (1, 8, 2), (1, 1, 1);")
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             ' A family of two classes shows in both.
             Assert.Equal("5", CellText(F, 8, 2))
@@ -116,7 +108,7 @@ Public Class CurriculaTests
     <Fact>
     Public Sub TypedHoursAreSavedAndComeBack()
         SeedSchool()
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             TypeInto(F, 8, 2, "3,5")
             TypeInto(F, 8, 1, "6")
@@ -129,7 +121,7 @@ Public Class CurriculaTests
         Finally
             F.Dispose()
         End Try
-        F = OpenForm()
+        F = OpenCurriculaForm()
         Try
             TypeInto(F, 8, 2, "3,5")
             TypeInto(F, 8, 1, "6")
@@ -138,7 +130,7 @@ Public Class CurriculaTests
         Finally
             F.Dispose()
         End Try
-        F = OpenForm()
+        F = OpenCurriculaForm()
         Try
             Assert.Equal("3.5", Replace(CellText(F, 8, 2), ",", "."))
             Assert.Equal("6", CellText(F, 8, 1))
@@ -151,7 +143,7 @@ Public Class CurriculaTests
     <Fact>
     Public Sub HoursOutOfRangeAreCorrectedAndZeroMakesNoFamily()
         SeedSchool()
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Using D As New DialogAnswerer
             Try
                 TypeInto(F, 8, 1, "40")
@@ -174,7 +166,7 @@ Public Class CurriculaTests
              "INSERT INTO families (cf, cg) VALUES (2, 2);",
              "INSERT INTO familytimesheet (cf, cp, w, x) VALUES (2, 8, 50, 0), (2, 8, 50, 50);",
              "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (2, 2, '2024-09-01', '2025-08-31'), (3, 3, '2024-09-01', '2025-08-31');")
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Dim Shown As String() = {}
         Using D As New DialogAnswerer(Sub(W)
                                           Dim G As DataGridView = CType(W, WhichGroupToPut).DataGridView1
@@ -205,7 +197,7 @@ Public Class CurriculaTests
     Public Sub DefaultPlanFillsEmptyClasses()
         SeedSchool()
         Exec("INSERT INTO default_cur (cs, cp, pri, kl5, kl10) VALUES (1, 1, 1, 5, 0), (1, 8, 2, 5, 0), (1, 26, 3, 2, 3);")
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             F.SetDefaultCurricula.PerformClick()
             ' 5А had hours, so it stays as it was; 5Б and 10А get the plan of their grade.
@@ -227,7 +219,7 @@ Public Class CurriculaTests
     <Fact>
     Public Sub SaveWritesParentsBeforeChildren()
         SeedSchool()
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             TypeInto(F, 8, 2, "4")
             ' What the teacher and pupil dialogs add to the new load, and a family deleted in memory.
@@ -258,7 +250,7 @@ Public Class CurriculaTests
              "INSERT INTO families (cf, cg) VALUES (2, 2);",
              "INSERT INTO familytimesheet (cf, cp, w, x) VALUES (2, 18, 50, 0), (2, 18, 50, 50);",
              "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (2, 2, '2024-09-01', '2025-08-31'), (3, 2, '2024-09-01', '2025-08-31');")
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Try
             Dim Taught = GridRow(F, 8).Cells("CG_1"), Untaught = GridRow(F, 18).Cells("CG_2")
             F.Button4.PerformClick()
@@ -277,7 +269,7 @@ Public Class CurriculaTests
     <Fact>
     Public Sub AddSubjectAddsARowOnceAndKeepsItThroughTheFilter()
         SeedSchool()
-        Dim F = OpenForm()
+        Dim F = OpenCurriculaForm()
         Using D As New DialogAnswerer(Sub(S)
                                           CType(S, SearchSubject).SelectedCP = 16
                                           S.Close()

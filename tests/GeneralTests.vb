@@ -11,21 +11,6 @@ Public Class GeneralTests
         TestSchool.Reset()
     End Sub
 
-    ''' <summary>
-    ''' Types Text into a cell as a user does (a combo cell picks the item with that text).
-    ''' </summary>
-    Private Shared Sub TypeIn(G As DataGridView, Row As Integer, Column As String, Text As String)
-        G.CurrentCell = G.Rows(Row).Cells(Column)
-        G.BeginEdit(True)
-        If TypeOf G.EditingControl Is ComboBox Then
-            Dim CB = CType(G.EditingControl, ComboBox)
-            CB.SelectedIndex = CB.FindStringExact(Text)
-        Else
-            G.EditingControl.Text = Text
-        End If
-        G.NotifyCurrentCellDirty(True)
-        G.EndEdit()
-    End Sub
 
     ''' <summary>
     ''' A left click in a cell (Column Nothing: in the row header), as the grid gets it from the mouse.

@@ -44,23 +44,6 @@ Public Class MetaTests
         GetType(Control).GetMethod("On" & EventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New MouseEventArgs(MouseButtons.Left, 1, X, Y, 0)})
     End Sub
 
-    ''' <summary>
-    ''' Types Text into a cell as a user does (a combo cell picks the item with that text); the new
-    ''' row's cell makes a new row. Returns the row's index.
-    ''' </summary>
-    Private Shared Function TypeIn(G As DataGridView, Row As Integer, Column As String, Text As String) As Integer
-        G.CurrentCell = G.Rows(Row).Cells(Column)
-        G.BeginEdit(True)
-        If TypeOf G.EditingControl Is ComboBox Then
-            Dim CB = CType(G.EditingControl, ComboBox)
-            CB.SelectedIndex = CB.FindStringExact(Text)
-        Else
-            G.EditingControl.Text = Text
-        End If
-        G.NotifyCurrentCellDirty(True)
-        G.EndEdit()
-        Return G.CurrentCell.RowIndex
-    End Function
 
     Private Shared Function Tile(FM As FamilyMaster, CT2 As Integer) As MetaGroupControl
         Return FM.Controls("MGC_" & CT2)
@@ -238,9 +221,7 @@ Public Class MetaTests
         TestSchool.Reset()
         Exec("INSERT INTO schoolgroups (cs, cy, gn, tog) VALUES (1, 1, '5А', 1), (1, 1, '5Б', 1);",
              "INSERT INTO tarif1 (cs, fio, dayon, dayoff) VALUES (1, 'Иванова Анна Петровна', '2024-09-01', '2025-08-31'), (1, 'Петров Пётр Ильич', '2024-09-01', '2025-08-31');")
-        Dim CF As New CurriculaForm
-        CF.InitMe()
-        CF.Show()
+        Dim CF = OpenCurriculaForm()
         Using D As New DialogAnswerer(Sub(F)
                                           Dim FM As FamilyMaster = F
                                           TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", "5А")
@@ -302,9 +283,7 @@ Public Class MetaTests
              "INSERT INTO families (cf, cg) VALUES (2, 3);",
              "INSERT INTO familytimesheet (cf, cp) VALUES (2, 8);",
              "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (3, 4, '2024-09-01', '2025-08-31');")
-        Dim CF As New CurriculaForm
-        CF.InitMe()
-        CF.Show()
+        Dim CF = OpenCurriculaForm()
         CF.CurriculaDataGridView.CurrentCell = Cell(CF, 8, 1)
         Dim Warning As String = ""
         Using D As New DialogAnswerer(Sub(F)

@@ -156,9 +156,7 @@ Public Class PrintingTests
         Dim SetCell = Sub(P As PrintCurricula, Subject As String, Column As String, Value As Integer)
                           P.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells("SubjectNameDataGridViewTextBoxColumn").Value = Subject).Cells(Column).Value = Value
                       End Sub
-        Dim C As New CurriculaForm
-        C.InitMe()
-        C.Show()
+        Dim C = OpenCurriculaForm()
         ' The work on the modal print form is queued, so that its own message boxes get answered.
         Dim Later = Function(Work As Action(Of PrintCurricula)) Sub(Form) Form.BeginInvoke(Sub() Work(Form))
         Using D As New DialogAnswerer(Later(

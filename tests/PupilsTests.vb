@@ -65,18 +65,6 @@ Public Class PupilsTests
         Assert.Equal("def", Addr)
         Assert.Equal({25, 0, 0}, RealNumberOfStudentsInTheGroup(1, CDS, #10/1/2024#, Addr, How))
     End Sub
-    Private Shared Function OpenCurriculaForm() As CurriculaForm
-        Dim F As New CurriculaForm
-        F.InitMe()
-        F.Show()
-        Application.DoEvents()
-        Return F
-    End Function
-
-    Private Shared Function GridRow(G As DataGridView, Column As String, Value As Object) As DataGridViewRow
-        Return G.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(Column).Value = Value)
-    End Function
-
     <Fact>
     Public Sub SubgroupCountEnteredFromADateIsStoredAndReadBack()
         SeedClassWithALoad()

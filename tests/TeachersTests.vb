@@ -20,14 +20,6 @@ Public Class TeachersTests
              "INSERT INTO family_ct1 (ct2, ct1, dayon, dayoff) VALUES (1, 1, '2024-09-01', '2025-08-31');")
     End Sub
 
-    Private Shared Function OpenCurriculaForm() As CurriculaForm
-        Dim F As New CurriculaForm
-        F.InitMe()
-        F.Show()
-        Application.DoEvents()
-        Return F
-    End Function
-
     Private Shared Function GridRow(G As DataGridView, Column As String, Value As Object) As DataGridViewRow
         Return GridRow(G.Rows.Cast(Of DataGridViewRow).ToArray, Column, Value)
     End Function

@@ -52,4 +52,37 @@ Public Module TestSchool
             .TypeOfSubjectsSort = 1
         End With
     End Sub
+
+    ''' <summary>
+    ''' The curriculum form as the menu opens it, shown.
+    ''' </summary>
+    Public Function OpenCurriculaForm() As Global.AssistantPro.CurriculaForm
+        Dim F As New Global.AssistantPro.CurriculaForm
+        F.InitMe()
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>
+    ''' Types Text into a cell as a user does (a combo cell picks the item with that text); the new
+    ''' row's cell makes a new row. Returns the row's index.
+    ''' </summary>
+    Public Function TypeIn(G As DataGridView, Row As Integer, Column As String, Text As String) As Integer
+        G.CurrentCell = G.Rows(Row).Cells(Column)
+        G.BeginEdit(True)
+        If TypeOf G.EditingControl Is ComboBox Then
+            Dim CB = CType(G.EditingControl, ComboBox)
+            CB.SelectedIndex = CB.FindStringExact(Text)
+        Else
+            G.EditingControl.Text = Text
+        End If
+        G.NotifyCurrentCellDirty(True)
+        G.EndEdit()
+        Return G.CurrentCell.RowIndex
+    End Function
+
+    Public Function GridRow(G As DataGridView, Column As String, Value As Object) As DataGridViewRow
+        Return G.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(Column).Value = Value)
+    End Function
 End Module
