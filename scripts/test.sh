@@ -6,4 +6,5 @@ cd "$(dirname "$0")/.."
 RESET_DB=1 bash scripts/setup.sh
 dotnet build -nologo tests/AssistantPro.Tests.vbproj
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/AssistantPro.Tests.dll "$@"
+# The tests run in the program's culture (Russian), as scripts/start.sh runs it.
+LANG=ru_RU.UTF-8 MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/AssistantPro.Tests.dll "$@"

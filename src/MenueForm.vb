@@ -120,10 +120,10 @@ Public Class MenueForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' The program ends: StartForm closes itself when this menu returns Abort, since closing only
+        ' this menu would leave it open.
+        Me.DialogResult = DialogResult.Abort
         Me.Close()
-        ' The program ends: closing only this menu would leave StartForm open, and under Mono
-        ' StartForm.Close() called from inside this modal menu left the program running.
-        Application.Exit()
     End Sub
 
     ''' <summary>

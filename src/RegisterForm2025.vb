@@ -12,9 +12,8 @@ Public Class RegisterForm2025
         UserReg.AllSchools.SetMe()
         UserReg.AllUsers.SetMe()
         UserReg.UserComps.SetMe()
-        ' Max throws when AllUsers is empty, so at least one user row must exist; with UIDs 5 and
-        ' 12 the box shows 13.
-        UID_TB1.Text = UserReg.AllUsers.Select(Function(X) X.UID).ToArray().Max() + 1
+        ' With UIDs 5 and 12 the box shows 13; with no users yet, 1.
+        UID_TB1.Text = UserReg.AllUsers.Select(Function(X) X.UID).DefaultIfEmpty(0).Max() + 1
     End Sub
 
     Private Sub RegisterForm2025_Load(sender As Object, e As EventArgs) Handles MyBase.Load

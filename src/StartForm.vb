@@ -96,10 +96,10 @@ Public Class StartForm
                 ApplySQLArrayToDB(SQLAr, False, True)
 
                 Dim F As New MenueForm
-                F.ShowDialog()
+                If F.ShowDialog() = DialogResult.Abort Then Me.Close()
             Else
                 Dim F As New MenueForm
-                F.ShowDialog()
+                If F.ShowDialog() = DialogResult.Abort Then Me.Close()
             End If
 
         Else

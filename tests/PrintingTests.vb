@@ -92,7 +92,7 @@ Public Class PrintingTests
             F.Button1.PerformClick()
             Assert.Equal(3, CInt(TestSchool.Scalar("SELECT count(*) FROM default_cur WHERE cs = 1 AND h_s_flag = 1")))
             Dim T = F.PrintingDataSet.AccountantDepartment
-            Assert.Equal({"_Вакансия Физика 6Б 2 0*0*0 1", "Иванова Мария Петровна Русский язык 5А 5 25*12*13 0", "Петров Иван Сергеевич Математика 6Б 4.5 20*10*10 0"},
+            Assert.Equal({"_Вакансия Физика 6Б 2 0*0*0 1", "Иванова Мария Петровна Русский язык 5А 5 25*12*13 0", "Петров Иван Сергеевич Математика 6Б 4,5 20*10*10 0"},
                          T.Select(Function(R) String.Join(" ", R.A, R.B, R.C, R.D, R.E, R.Mistake)).ToArray)
             Assert.Equal({"5А 25*12*13", "6Б 20*10*10"}, T.Where(Function(R) R.MarkScjoolGroups = 1).Select(Function(R) R.I & " " & R.J).ToArray)
             Assert.Equal(1, Shown(F.ReportViewer1))
@@ -140,7 +140,7 @@ Public Class PrintingTests
             F.Button1.PerformClick()
             Assert.Equal(4, CInt(TestSchool.Scalar("SELECT h_s_flag FROM default_cur WHERE cs = 1 AND cp = 8")))
             Dim H = Function(V As Object) If(IsDBNull(V), "", CStr(V))
-            Assert.Equal({"_Вакансия ОШ 2  2", "Иванова Мария Петровна ОШ 5  5", "Петров Иван Сергеевич ОШ  4.5 4.5", "Итого по ОШ  7 4.5 11.5", "ВСЕГО Все СП 7 4.5 11.5"},
+            Assert.Equal({"_Вакансия ОШ 2  2", "Иванова Мария Петровна ОШ 5  5", "Петров Иван Сергеевич ОШ  4,5 4,5", "Итого по ОШ  7 4,5 11,5", "ВСЕГО Все СП 7 4,5 11,5"},
                          F.PrintingDataSet.PersonTimeSheet.Select("", "SRT").Select(Function(R) String.Join(" ", R("FIO"), R("SP"), H(R("C5")), H(R("V5")), H(R("T")))).ToArray)
             Assert.Equal(5, Shown(F.ReportViewer2))
             Assert.Empty(D.Messages)
@@ -186,8 +186,8 @@ Public Class PrintingTests
         End Using
         C.Dispose()
         Assert.Equal({"1:1:300 8:1:300 18:3:5", "1:1:1 8:1:300 18:3:5"}, Saved)
-        Assert.Equal({"Математика 6Б 4.5 1 300", "Русский язык 5А 5 1 1", "Физика 6Б 2/0 3 5"}, Plan.OrderBy(Function(X) X).ToArray)
-        Assert.Equal({"Математика 6Б 4.5 1", "Русский язык 5А 5 1", "Физика 6Б 2 3"}, Tariff)
+        Assert.Equal({"Математика 6Б 4,5 1 300", "Русский язык 5А 5 1 1", "Физика 6Б 2/0 3 5"}, Plan.OrderBy(Function(X) X).ToArray)
+        Assert.Equal({"Математика 6Б 4,5 1", "Русский язык 5А 5 1", "Физика 6Б 2 3"}, Tariff)
         Assert.True(Shown1 > 3 And Shown2 > 3)
     End Sub
 

@@ -8,19 +8,22 @@ Imports AssistantPro
 Public Class StartTests
     Private Shared ReadOnly CompID As Long = New UserClass().DriveSerialNumber
 
-    ''' <summary>Records the name of each form the program opens as a dialog, and closes it.</summary>
-    Private Shared Function Recording(Opened As List(Of String)) As Action(Of Form)
+    ''' <summary>
+    ''' Records the name of each form the program opens as a dialog, and closes it (the menu by its
+    ''' button "Выход из приложения" when ByExit is set).
+    ''' </summary>
+    Private Shared Function Recording(Opened As List(Of String), Optional ByExit As Boolean = False) As Action(Of Form)
         Return Sub(M)
                    Opened.Add(M.GetType.Name)
-                   M.Close()
+                   If ByExit Then CType(M, MenueForm).Button1.PerformClick() Else M.Close()
                End Sub
     End Function
 
     ''' <summary>Shows StartForm; returns the names of the forms it opened and the messages shown.</summary>
-    Private Shared Function StartAndLogIn(Optional SetDate As Date? = Nothing) As (Opened As List(Of String), Messages As List(Of String), F As StartForm)
+    Private Shared Function StartAndLogIn(Optional SetDate As Date? = Nothing, Optional ByExit As Boolean = False) As (Opened As List(Of String), Messages As List(Of String), F As StartForm)
         Dim Opened As New List(Of String)
         Dim F As New StartForm
-        Using D As New DialogAnswerer(Recording(Opened))
+        Using D As New DialogAnswerer(Recording(Opened, ByExit))
             F.Show()
             Application.DoEvents()
             If Not F.IsDisposed AndAlso F.Visible Then
@@ -43,23 +46,25 @@ Public Class StartTests
         Assert.Equal({"MenueForm"}, R.Opened)
         Assert.Equal(1, Global.AssistantPro.My.MySettings.Default.CodeSchool)
         Assert.Equal(#9/1/2024#, Global.AssistantPro.My.MySettings.Default.DayOn)
+        Assert.True(R.F.Visible)
         R.F.Dispose()
     End Sub
 
+    ''' <summary>The menu's "Выход из приложения" then closes the start too, and so the program.</summary>
     <Fact>
     Public Sub BoundComputerLogsInOnTheChosenDate()
         TestSchool.Reset()
         TestSchool.Exec("INSERT INTO schools (cs, schoolname) VALUES (20, 'Школа №20');",
                         "INSERT INTO users (uid, cs, un, thepass, dayon) VALUES (7, 20, 'Иванова', 'pw', '2025-03-10');",
                         "INSERT INTO usercomps (uid, compid) VALUES (7, " & CompID & ");")
-        Dim R = StartAndLogIn(#3/12/2025#)
+        Dim R = StartAndLogIn(#3/12/2025#, ByExit:=True)
         Assert.Empty(R.Messages)
         Assert.Equal({"Школа №20", "Иванова"}, {R.F.TextBox1.Text, R.F.TextBox3.Text})
         Assert.Equal({"MenueForm"}, R.Opened)
         Assert.Equal(#3/12/2025#, CDate(TestSchool.Scalar("SELECT dayon FROM users WHERE uid = 7")))
         Assert.Equal(20, Global.AssistantPro.My.MySettings.Default.CodeSchool)
         Assert.Equal(#3/12/2025#, Global.AssistantPro.My.MySettings.Default.DayOn)
-        R.F.Dispose()
+        Assert.True(R.F.IsDisposed)
     End Sub
 
     ''' <summary>
@@ -93,27 +98,26 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>On the shipped database, with no users yet: the first user gets id 1.</summary>
     <Fact>
     Public Sub RegisterFormSavesSchoolUserAndComputer()
         TestSchool.Reset()
-        TestSchool.Exec("INSERT INTO schools (cs, schoolname) VALUES (20, 'Школа №20');",
-                        "INSERT INTO users (uid, cs, un) VALUES (7, 20, 'Иванова');")
         Dim F As New RegisterForm2025
         F.InitMe()
         F.Show()
         Using D As New DialogAnswerer
             F.SC_TB.Text = "21" : F.SchoolName_TB.Text = "Гимназия №21"
             F.Button1.PerformClick()
-            Assert.Equal("8", F.UID_TB1.Text)
+            Assert.Equal("1", F.UID_TB1.Text)
             F.CS_TB1.Text = "21" : F.UN_TB1.Text = "Петров"
             F.Button2.PerformClick()
-            F.UID_TB2.Text = "8"
+            F.UID_TB2.Text = "1"
             F.Button3.PerformClick()
             Assert.Equal({"Удалось :)", "Удалось :)", "Удалось :)"}, D.Messages)
         End Using
         Assert.Equal("Гимназия №21", TestSchool.Scalar("SELECT schoolname FROM schools WHERE cs = 21"))
-        Assert.Equal("21 Петров 2025-09-01", TestSchool.Scalar("SELECT cs || ' ' || un || ' ' || dayon FROM users WHERE uid = 8"))
-        Assert.Equal(8, TestSchool.Scalar("SELECT uid FROM usercomps WHERE compid = " & CompID))
+        Assert.Equal("21 Петров 2025-09-01", TestSchool.Scalar("SELECT cs || ' ' || un || ' ' || dayon FROM users WHERE uid = 1"))
+        Assert.Equal(1, TestSchool.Scalar("SELECT uid FROM usercomps WHERE compid = " & CompID))
 
         ' Reloaded, the grids follow each other: school 21 shows its user, and that user this computer.
         F.InitMe()

@@ -236,8 +236,8 @@ Public Class TeachersTests
         ' One item per load column (5А Математика, 5А Английский twice, 5Б Математика): the period starting
         ' that day and its teacher; 0 where nothing starts or a new one does.
         Assert.Equal({"CT2_1", "CT2_3", "CT2_4", "CT2_2"}, Table.Columns.Cast(Of DataColumn).Skip(3).Select(Function(C) C.ColumnName).ToArray)
-        Assert.Equal({"09/01/2024 1:0:0:0 1:0:0:0", "01/01/2025 0:0:0:0 2:0:0:0"},
-                     Table.Rows.Cast(Of DataRow).Select(Function(R) Format(R("DayOn"), "MM/dd/yyyy") & " " & R("CF1S") & " " & R("CT1S")).ToArray)
+        Assert.Equal({"01.09.2024 1:0:0:0 1:0:0:0", "01.01.2025 0:0:0:0 2:0:0:0"},
+                     Table.Rows.Cast(Of DataRow).Select(Function(R) Format(R("DayOn"), "dd.MM.yyyy") & " " & R("CF1S") & " " & R("CT1S")).ToArray)
         Assert.Equal("1 2024-09-01 2024-12-31; 2 2025-01-01 2025-08-31", Periods(1))
     End Sub
 
