@@ -13,10 +13,10 @@ Public Class BoundDataGridView
 
     Private Shared ReadOnly OnMono As Boolean = Not IsNothing(Type.GetType("Mono.Runtime"))
     Private WithEvents Source As BindingSource
-    Private Adding As Boolean
     ' The item added for the new row until it is committed, and whether the user has put a value in it.
     Private Pending As DataRowView
     Private Touched As Boolean
+    Private Tip As ToolTip
 
     Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
         Source = TryCast(DataSource, BindingSource)
@@ -36,16 +36,29 @@ Public Class BoundDataGridView
             Exit Sub
         End If
         Dim Col As Integer = CurrentCell.ColumnIndex
-        Adding = True
         Dim Item As DataRowView = Source.AddNew()
-        Adding = False
         CurrentCell = Rows(Rows.Count - 2).Cells(Col)
         Pending = Item
         Touched = False
     End Sub
 
+    ''' <summary>
+    ''' Mono hands a committed value to the bound row at once: in a list sorted on that column the row
+    ''' moves during the commit, and the grid writes the text again into the row that now stands at
+    ''' its index. As in the framework, the row is held in edit until it is left, so it moves once.
+    ''' </summary>
+    Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+        MyBase.OnCellBeginEdit(e)
+        If OnMono AndAlso Not e.Cancel AndAlso Not IsNothing(Source) Then TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)?.BeginEdit()
+    End Sub
+
+    ''' <summary>
+    ''' An emptied cell gives the bound row DBNull, as in the framework (Mono hands it ""), so a
+    ''' column that takes no nulls refuses the row when it is committed.
+    ''' </summary>
     Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
         If Not IsNothing(Pending) Then Touched = True
+        If OnMono AndAlso IsCurrentCellInEditMode AndAlso Equals(CurrentCell.Value, "") AndAlso Not IsNothing(Source) Then CurrentCell.Value = DBNull.Value
         MyBase.OnCellValueChanged(e)
     End Sub
 
@@ -66,8 +79,25 @@ Public Class BoundDataGridView
         MyBase.OnLeave(e)
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid never shows a cell's ToolTipText (and its ShowCellToolTips starts False): here the
+    ''' grid's own tooltip shows it while the mouse is on the cell; ShowAlways, since under Xvfb with no
+    ''' window manager no form counts as active.
+    ''' </summary>
+    Protected Overrides Sub OnCellMouseEnter(e As DataGridViewCellEventArgs)
+        MyBase.OnCellMouseEnter(e)
+        If Not OnMono OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
+        If IsNothing(Tip) Then Tip = New ToolTip With {.ShowAlways = True}
+        Tip.SetToolTip(Me, Rows(e.RowIndex).Cells(e.ColumnIndex).ToolTipText)
+    End Sub
+
+    Protected Overrides Sub OnCellMouseLeave(e As DataGridViewCellEventArgs)
+        MyBase.OnCellMouseLeave(e)
+        Tip?.SetToolTip(Me, "")
+    End Sub
+
     Private Sub Source_ListChanged(sender As Object, e As ListChangedEventArgs) Handles Source.ListChanged
-        If Not OnMono Or Adding Or e.ListChangedType <> ListChangedType.ItemAdded Then Exit Sub
+        If Not OnMono Or e.ListChangedType <> ListChangedType.ItemAdded Then Exit Sub
         Pending = Nothing
         For Each R As DataGridViewRow In Rows.Cast(Of DataGridViewRow).Where(Function(X) Not X.IsNewRow AndAlso IsNothing(X.DataBoundItem)).ToArray
             Rows.Remove(R)

@@ -15,7 +15,7 @@ Partial Class CurriculaForm
         Me.InterfaceFlag1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CurDataSet = New AssistantPro.CurDataSet()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.CurriculaDataGridView = New System.Windows.Forms.DataGridView()
+        Me.CurriculaDataGridView = New AssistantPro.BoundDataGridView()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
@@ -408,7 +408,7 @@ Partial Class CurriculaForm
     Friend WithEvents InterfaceFlag1BindingSource As BindingSource
     Friend WithEvents CurDataSet As AssistantPro.CurDataSet
     Friend WithEvents Button1 As Button
-    Friend WithEvents CurriculaDataGridView As DataGridView
+    Friend WithEvents CurriculaDataGridView As AssistantPro.BoundDataGridView
     Friend WithEvents Button2 As Button
     Friend WithEvents Button3 As Button
     Friend WithEvents ComboBox2 As ComboBox

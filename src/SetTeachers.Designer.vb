@@ -34,7 +34,7 @@ Partial Class SetTeachers
         Me.GroupsDescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TimeSheetTeacher1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CurDataSet = New AssistantPro.CurDataSet()
-        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2 = New AssistantPro.BoundDataGridView()
         Me.CPSDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CT1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.FIODataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -279,7 +279,7 @@ Partial Class SetTeachers
     Friend WithEvents GroupsDescriptionDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents TimeSheetTeacher1BindingSource As BindingSource
     Friend WithEvents CurDataSet As CurDataSet
-    Friend WithEvents DataGridView2 As DataGridView
+    Friend WithEvents DataGridView2 As AssistantPro.BoundDataGridView
     Friend WithEvents CPSDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
     Friend WithEvents CT1DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents FIODataGridViewTextBoxColumn As DataGridViewTextBoxColumn

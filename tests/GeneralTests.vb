@@ -12,22 +12,6 @@ Public Class GeneralTests
     End Sub
 
 
-    ''' <summary>
-    ''' A left click in a cell (Column Nothing: in the row header), as the grid gets it from the mouse.
-    ''' </summary>
-    Private Shared Sub Click(G As DataGridView, Row As Integer, Optional Column As String = Nothing)
-        Dim R As Rectangle = G.GetRowDisplayRectangle(Row, False)
-        Dim X As Integer = G.RowHeadersWidth \ 2
-        If Column IsNot Nothing Then
-            Dim C As Rectangle = G.GetCellDisplayRectangle(G.Columns(Column).Index, Row, False)
-            X = C.X + C.Width \ 2
-        End If
-        Dim E As New MouseEventArgs(MouseButtons.Left, 1, X, R.Y + R.Height \ 2, 0)
-        For Each Name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-            GetType(DataGridView).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(G, {E})
-        Next
-    End Sub
-
     Private Shared Function RowOf(G As DataGridView, Column As String, Value As Object) As Integer
         Return G.Rows.Cast(Of DataGridViewRow).First(Function(R) Equals(R.Cells(Column).Value, Value)).Index
     End Function
@@ -56,6 +40,38 @@ Public Class GeneralTests
         Dim CDS As New CurDataSet
         CDS.SchoolParts.SetMe()
         Assert.Equal({"Нач.шк./10", "ОШ/0"}, CDS.SchoolParts.Where(Function(X) X.CSP > 0).OrderBy(Function(X) X.CSP).Select(Function(X) X.ShortName & "/" & X.R))
+    End Sub
+
+    ''' <summary>
+    ''' Types Text into a cell as a user does: a click in the cell, the text, Enter.
+    ''' </summary>
+    Private Shared Sub TypeAndEnter(G As DataGridView, Row As Integer, Column As String, Text As String)
+        Click(G, Row, Column)
+        G.BeginEdit(True)
+        G.EditingControl.Text = Text
+        GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(G, {Keys.Enter})
+    End Sub
+
+    ''' <summary>
+    ''' In a grid sorted on the edited column, a renamed row moves once and no other row changes; an
+    ''' emptied required name gets the form's own message and is not saved.
+    ''' </summary>
+    <Fact>
+    Public Sub RenamedDivisionMovesOnceAndAnEmptiedNameIsRefused()
+        TestSchool.Exec("INSERT INTO shoolparts (cs, fullname, shortname) VALUES (1, 'Начальная школа', 'НШ'), (1, 'Основная школа', 'ОШ');")
+        Using D As New DialogAnswerer
+            Dim F As New SchoolPartsForm
+            F.InitMe() : F.Show()
+            Dim G = F.DataGridView1
+            Dim Names = Function() G.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow).Select(Function(R) R.Cells("FullNameDataGridViewTextBoxColumn").Value & "/" & R.Cells("ShortNameDataGridViewTextBoxColumn").Value).ToArray
+            TypeAndEnter(G, 0, "FullNameDataGridViewTextBoxColumn", "Школа начальная")
+            Assert.Equal({"Основная школа/ОШ", "Школа начальная/НШ"}, Names())
+            TypeAndEnter(G, 0, "FullNameDataGridViewTextBoxColumn", "")
+            Assert.Contains("'Полное наименование структурного подразделения'" & vbLf & "не может оставаться пустым", Assert.Single(D.Messages))
+            F.Button2.PerformClick()
+            Assert.False(F.Visible)
+        End Using
+        Assert.Equal("НШ:Школа начальная ОШ:Основная школа", TestSchool.Scalar("SELECT string_agg(shortname || ':' || fullname, ' ' ORDER BY csp) FROM shoolparts"))
     End Sub
 
     <Fact>

@@ -102,8 +102,11 @@ Public Class TeachersTests
         Assert.Equal("2 2024-10-01 2025-08-31", Periods(2))
     End Sub
 
+    ''' <summary>
+    ''' Overlapping periods are refused; once one is deleted by a click on its row header, the rest is taken.
+    ''' </summary>
     <Fact>
-    Public Sub OverlappingPeriodsAreNotTakenFromSetTeachers()
+    Public Sub OverlappingPeriodsAreNotTakenFromSetTeachersUntilOneIsDeleted()
         SeedSchool()
         Dim F = OpenCurriculaForm()
         Try
@@ -115,19 +118,23 @@ Public Class TeachersTests
                     ' A second teacher for the whole year, over Иванова's period.
                     S.Button3.PerformClick()
                     S.Button2.PerformClick()
+                    Click(S.DataGridView2, GridRow(S.DataGridView2, "FIODataGridViewTextBoxColumn", "Иванова Анна Петровна").Index)
+                    S.Button2.PerformClick()
                     S.Button1.PerformClick()
                 End Sub)
                 F.ForChoosenHoursToolStripMenuItem.PerformClick()
                 NoFailure()
-                Assert.Single(D.Messages)
                 Assert.Contains("нагрузка передана одновременно нескольким учителям", D.Messages(0))
+                Assert.Equal("Удалить запись?", D.Messages(1))
+                Assert.Equal(2, D.Messages.Count)
             End Using
-            Assert.False(S.UseMe)
+            Assert.True(S.UseMe)
             F.Button2.PerformClick()
         Finally
             F.Dispose()
         End Try
-        Assert.Equal("1 2024-09-01 2025-08-31", Periods(1))
+        ' The deleted period ends the day before it starts.
+        Assert.Equal({"1 2024-09-01 2024-08-31", "2 2024-09-01 2025-08-31"}, Split(Periods(1), "; ").OrderBy(Function(X) X))
     End Sub
 
     <Fact>

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Npgsql
 
 ''' <summary>
@@ -81,6 +82,22 @@ Public Module TestSchool
         G.EndEdit()
         Return G.CurrentCell.RowIndex
     End Function
+
+    ''' <summary>
+    ''' A left click in a cell (Column Nothing: in the row header), as the grid gets it from the mouse.
+    ''' </summary>
+    Public Sub Click(G As DataGridView, Row As Integer, Optional Column As String = Nothing)
+        Dim R As Rectangle = G.GetRowDisplayRectangle(Row, False)
+        Dim X As Integer = G.RowHeadersWidth \ 2
+        If Column IsNot Nothing Then
+            Dim C As Rectangle = G.GetCellDisplayRectangle(G.Columns(Column).Index, Row, False)
+            X = C.X + C.Width \ 2
+        End If
+        Dim E As New MouseEventArgs(MouseButtons.Left, 1, X, R.Y + R.Height \ 2, 0)
+        For Each Name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(G, {E})
+        Next
+    End Sub
 
     Public Function GridRow(G As DataGridView, Column As String, Value As Object) As DataGridViewRow
         Return G.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(Column).Value = Value)
