@@ -73,7 +73,13 @@ Partial Public Class CurriculaForm
                             End If
                         End If
                     Else
-                        Stop
+                        If ShowNoStudentTimeSheet Then
+                            CurCell.Style.BackColor = X1(0)
+                            CurCell.Style.SelectionBackColor = X1(1)
+                        Else
+                            CurCell.Style.BackColor = X2(0)
+                            CurCell.Style.SelectionBackColor = X2(1)
+                        End If
                     End If
                 End If
                 CurCell = Nothing
@@ -167,7 +173,13 @@ Partial Public Class CurriculaForm
                             End If
                         End If
                     Else
-                        Stop
+                        If ShowNoTeacherTimesheet Then
+                            CurCell.Style.BackColor = X1(0)
+                            CurCell.Style.SelectionBackColor = X1(1)
+                        Else
+                            CurCell.Style.BackColor = X2(0)
+                            CurCell.Style.SelectionBackColor = X2(1)
+                        End If
                     End If
                 End If
                 CurCell = Nothing
@@ -214,6 +226,7 @@ Partial Public Class CurriculaForm
             ' The entered numbers are saved only when the sheet reports UseMe after the dialog
             ' closes.
             If F.UseMe Then SaveNOSData(Total, F.NOSDataTable)
+            F.Dispose()
         Else
             Dim S As String
             S = "Дорогой пользователь!"
