@@ -149,7 +149,7 @@ Public Class FamilyMaster
                     End If
                     For i As Integer = 0 To UBound(TextFromCS)
                         strMessage &= vbLf & TextFromCS(i)
-                        If UBound(TextFromCS) = 4 Then Exit For
+                        If i = 4 AndAlso UBound(TextFromCS) = 4 Then Exit For
                         ' At most five conflicts are listed; with eight, the remaining count is
                         ' UBound 7 - 4 = 3.
                         If i = 4 Then

@@ -315,4 +315,36 @@ Public Class MetaTests
         Assert.Equal("1:1:0 1:2:1 1:3:0 2:3:1", String.Join(" ", From R In CDS.Families Order By R.CF, R.CG Select R.CF & ":" & R.CG & ":" & R.IsDeleted))
         Assert.Equal("1:0 2:1 3:1", String.Join(" ", From R In CDS.FamilyTimesheet Order By R.CT2 Select R.CT2 & ":" & R.IsDeleted))
     End Sub
+
+    ''' <summary>
+    ''' With exactly five crossed loads, all five are listed before the user agrees to delete them.
+    ''' </summary>
+    <Fact>
+    Public Sub FiveCrossedLoadsAreAllListed()
+        School()
+        Exec("INSERT INTO schoolgroups (cs, cy, gn, tog) SELECT 1, 1, '5' || L, 1 FROM unnest(ARRAY['В', 'Г', 'Д', 'Е', 'Ж']) L;",
+             "INSERT INTO familieskey (cs, cy) SELECT 1, 1 FROM generate_series(2, 6);",
+             "INSERT INTO families (cf, cg) SELECT N, N + 1 FROM generate_series(2, 6) N;",
+             "INSERT INTO familytimesheet (cf, cp) SELECT N, 8 FROM generate_series(2, 6) N;")
+        Dim CF = OpenCurriculaForm()
+        CF.CurriculaDataGridView.CurrentCell = Cell(CF, 8, 1)
+        Dim Warning As String = ""
+        Using D As New DialogAnswerer(Sub(F)
+                                          Dim FM As FamilyMaster = F
+                                          For Each Name In {"5В", "5Г", "5Д", "5Е", "5Ж"}
+                                              TypeIn(FM.DataGridView1, FM.DataGridView1.NewRowIndex, "CGDataGridViewTextBoxColumn", Name)
+                                          Next
+                                          Using D2 As DialogAnswerer = Inner(Of Form)()
+                                              D2.Answer = DialogResult.No
+                                              FM.Button1.PerformClick()
+                                              Warning = D2.Messages.Single
+                                          End Using
+                                          FM.Close()
+                                      End Sub)
+            CF.MetaGroupsMenuItem.PerformClick()
+        End Using
+        CF.Dispose()
+        Assert.Equal({"5В", "5Г", "5Д", "5Е", "5Ж"}, From L In Split(Warning, vbLf) Where L.EndsWith(" Математика") Select L.Replace(" Математика", ""))
+        Assert.DoesNotContain("еще", Warning)
+    End Sub
 End Class
