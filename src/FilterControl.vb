@@ -64,6 +64,8 @@ Public Class FilterControl
             .Columns("CPDataGridViewTextBoxColumn").Visible = False
             .Columns("ParTextDataGridViewTextBoxColumn").Width = DataGridView2.Width - 25
         End With
+        SchoolPartsBindingSource.Sort = "ShortName"
+        ParallelesBindingSource.Sort = "CP"
         ' выделяем записи
         For Each Row As DataGridViewRow In DataGridView1.Rows
             ' Only the first row with the stored key is selected. If no row matches, nothing is
@@ -80,8 +82,6 @@ Public Class FilterControl
                 Exit For
             End If
         Next
-        SchoolPartsBindingSource.Sort = "ShortName"
-        ParallelesBindingSource.Sort = "CP"
     End Sub
 
 End Class
