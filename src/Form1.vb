@@ -43,6 +43,7 @@ Public Class Form1
         frm.InitMe()
         ' ShowDialog blocks this panel until the form closes; Show does not.
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -63,6 +64,7 @@ Public Class Form1
         frm = New SearchSubject
         frm.InitMe()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -72,6 +74,7 @@ Public Class Form1
         frm = New CurriculaForm
         frm.InitMe()
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -80,6 +83,7 @@ Public Class Form1
 
         frm = New SetDefaultCur
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -88,6 +92,7 @@ Public Class Form1
 
         frm = New StartForm
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -115,6 +120,7 @@ Public Class Form1
 
         frm = New MenueForm
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
