@@ -139,32 +139,39 @@ Public Class MenueForm
             Dim agM As New SchoolPartsForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "Teachers" Then
             'Список сотрудников на дату
             Dim agM As New Tarif1Form
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "SchoolGroups" Then
             'Список классов
             Dim agM As New SchoolGroupsForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "DefaultCurricula" Then
             ' Shown without InitMe, unlike the others.
             Dim agM As New SetDefaultCur
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "Curricula" Then
             Dim agM As New CurriculaForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "SchoolGroupsNOS" Then
             Dim agM As New NumberOfStudentsForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "PintNotification" Then
             Dim agM As New NotificationForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "PintForAcc" Then
             'печать финотчета
             Dim agM As New AccountantDepartmentForm
@@ -172,16 +179,19 @@ Public Class MenueForm
             ' before ShowDialog.
             agM.MyRegime = 1
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "AllTeachers" Then
             'Нагрузка учителей для методиста
             Dim agM As New AccountantDepartmentForm
             agM.MyRegime = 2
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "KlRuks" Then
             'Вывод на печать классных руководителей на дату
             Dim agM As New PrintKlRukForm
             agM.InitMe()
             agM.ShowDialog()
+            agM.Dispose()
         ElseIf e.Node.Name = "MyVideo" Then
             OpenLink("https://video.example/instruction")
         End If
