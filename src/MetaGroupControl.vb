@@ -139,6 +139,7 @@ Public Class MetaGroupControl
         NewX = Math.Round(NewX, 0)
         Me.Left = NewY * HorisontalStep
         Me.Top = NewX * VerticalStep
+        If Me.Top < MinimumOfTop Then Me.Top = Me.Top + VerticalStep
         SendMyCoordinatesToDataBase()
 
         'Определяем прямоугольник корзинки, проверяем пересечение и при согласии удаляем метагруппу
@@ -279,6 +280,7 @@ Public Class MetaGroupControl
                 SetTheSubject(S)
 
             End If
+            S.Dispose()
         Else
             IsSelected = Not IsSelected
             CallParantMarkSelectedControls()
@@ -326,6 +328,7 @@ Public Class MetaGroupControl
             LF.InitListOfTeachers(myCT2)
             LF.Text = Subject.Text & ". Назначение учителей"
             LF.ShowDialog()
+            LF.Dispose()
             Dim AL As AllLists = ParentAllLists()
             ' The rows are read again after the dialog closes, so changes made there show on the
             ' label.
@@ -362,6 +365,7 @@ Public Class MetaGroupControl
             LF.InitListOfNC(myCT2)
             LF.Text = Subject.Text & ". Назначение наполняемости"
             LF.ShowDialog()
+            LF.Dispose()
             Dim AL As AllLists = ParentAllLists()
             Dim MGT As AllLists.MetagroupNCRow() = AL.MetagroupNC.Select("CT2 =" & myCT2 & " AND " & CurrentDateFilter())
             If MGT.Length = 0 Then
@@ -381,6 +385,7 @@ Public Class MetaGroupControl
             LF.InitListOfHours(myCT2)
             LF.Text = Subject.Text & ". Недельная нагрузка"
             LF.ShowDialog()
+            LF.Dispose()
             Dim AL As AllLists = ParentAllLists()
             Dim MGT As AllLists.MetagroupHoursRow() = AL.MetagroupHours.Select("CT2 =" & myCT2 & " AND " & CurrentDateFilter())
             If MGT.Length = 0 Then
