@@ -40,7 +40,7 @@ Partial Public Class PrintingDataSet
                             Me.Rows.Add(R2)
                             arrC = {R2}
                         Else
-                            Stop
+                            Continue For
                         End If
                     End If
                     'добавляем часы
