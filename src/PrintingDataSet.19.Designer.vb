@@ -108,7 +108,7 @@ Partial Public Class PrintingDataSet
                             End If
                         End If
                     Else
-                        Stop
+                        Continue For
                     End If
                 Next
             Next
