@@ -145,7 +145,7 @@ Partial Class PrintingDataSet
                         If KK(1) = "" Then KK(1) = "1"
                         Dim FF() As CurDataSet.SchoolGroupsRow = CDS.SchoolGroups.Select("TOG =2 AND GN ='" & KK(0) & "'", "CG")
                         'Если мы за этот курс дойдем, то добавляем
-                        If FF.Length >= CInt(Val(KK(1))) Then
+                        If CInt(Val(KK(1))) > 0 AndAlso FF.Length >= CInt(Val(KK(1))) Then
                             Dim RR1() As CurDataSet.schoolGroupnosRow = CDS.schoolGroupnos.Select("CG =" & FF(CInt(Val(KK(1))) - 1).CG & " AND " & DAYON, "DayOn")
                             Dim NC1 As String = "0*0*0"
                             If RR1.Length > 0 Then

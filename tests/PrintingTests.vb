@@ -108,18 +108,19 @@ Public Class PrintingTests
     Public Sub ExportMarksMissingAndNegativeCounts()
         Seed()
         ' 21 home-schooled pupils of 6Б (more than the class's 20): a negative count for Математика;
-        ' Русский in 7В, which has no count: a mistake in the load (1) and in the class list beside it (2).
-        TestSchool.Exec("INSERT INTO schoolgroups (cs, cy, gn, tog, csp) VALUES (1, 1, '6Б', 2, 1), (1, 1, '7В', 1, 1);",
+        ' Русский in 7В, which has no count: a mistake in the load (1) and in the class list beside it (2);
+        ' Физика for the 6Б half with 6В, named "6БHВ": no course number after the H.
+        TestSchool.Exec("INSERT INTO schoolgroups (cs, cy, gn, tog, csp) VALUES (1, 1, '6Б', 2, 1), (1, 1, '7В', 1, 1), (1, 1, '6В', 1, 1);",
                         "INSERT INTO schoolgroupnos VALUES (3, '2024-09-01', 21, 11, 10);",
-                        "INSERT INTO familieskey (cs, cy) VALUES (1, 1);", "INSERT INTO families VALUES (3, 4, 0);",
-                        "INSERT INTO familytimesheet (cf, cp) VALUES (3, 1);",
-                        "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (4, 3, '2024-09-01', '2025-08-31');",
-                        "INSERT INTO family_ct1 (ct2, ct1, dayon, dayoff) VALUES (4, 1, '2024-09-01', '2025-08-31');")
+                        "INSERT INTO familieskey (cs, cy) VALUES (1, 1), (1, 1);", "INSERT INTO families VALUES (3, 4, 0), (4, 3, 0), (4, 5, 0);",
+                        "INSERT INTO familytimesheet (cf, cp) VALUES (3, 1), (4, 18);",
+                        "INSERT INTO family_h (ct2, h, dayon, dayoff) VALUES (4, 3, '2024-09-01', '2025-08-31'), (5, 1, '2024-09-01', '2025-08-31');",
+                        "INSERT INTO family_ct1 (ct2, ct1, dayon, dayoff) VALUES (4, 1, '2024-09-01', '2025-08-31'), (5, 2, '2024-09-01', '2025-08-31');")
         Using D As New DialogAnswerer
             Dim F As New AccountantDepartmentForm With {.MyRegime = 1}
             F.Show()
             F.Button1.PerformClick()
-            Assert.Equal({"Физика 6Б 0*0*0 1 0 5А 25*12*13", "Русский язык 5А 25*12*13 0 0 6Б 20*10*10", "Русский язык 7В 0*0*0 3 0 7В 0*0*0", "Математика 6Б -1*-1*0 0 1  "},
+            Assert.Equal({"Физика 6Б 0*0*0 1 0 5А 25*12*13", "Русский язык 5А 25*12*13 0 0 6Б 20*10*10", "Русский язык 7В 0*0*0 3 0 7В 0*0*0", "Математика 6Б -1*-1*0 2 1 6БHВ 0*0*0", "Физика 6БHВ 21*11*10 0 0  "},
                          F.PrintingDataSet.AccountantDepartment.Select(Function(R) String.Join(" ", R.B, R.C, R.E, R.Mistake, R.Negatives, R("I"), R("J"))).ToArray)
             ' Negatives: the problem can't be ignored; only the flagged rows are shown.
             Assert.False(F.Button2.Enabled)
