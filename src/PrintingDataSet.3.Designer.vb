@@ -34,7 +34,7 @@ Partial Public Class PrintingDataSet
                 End If
             Next
             If Me.Rows.Count >= 1 Then
-                GNx = (From X As PrintingDataSet.TeachersTimeSheetRow In Me.Rows Select X.SrtSB).ToArray().Min - 1
+                GNx = (From X As PrintingDataSet.TeachersTimeSheetRow In Me.Rows Select X.SrtGN).ToArray().Min - 1
                 arr2 = (From X As PrintingDataSet.TeachersTimeSheetRow In Me.Rows Select X.FIO).ToArray()
                 arr2 = arr2.Union(New String() {}).ToArray
                 arr3 = (From X As PrintingDataSet.TeachersTimeSheetRow In Me.Rows Select X.Subject).ToArray()
