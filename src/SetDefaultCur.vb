@@ -123,6 +123,7 @@ Public Class SetDefaultCur
                 Me.Close()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation + vbOKOnly, My.MySettings.Default.ProjectNick)
         End Try
 
     End Sub
