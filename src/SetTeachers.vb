@@ -298,7 +298,7 @@ Public Class SetTeachers
                     ' contiguous, while one starting on day 12 leaves day 11 uncovered.
                     If DT(i).DayOn.AddDays(-1) > DT(i - 1).DayOff Then
                         AG = AG.Append(i).ToArray()
-                        Dim S As String = "C " & Format(DT(i - 1).DayOff, "dd MMMM yyyy") & " по " & Format(DT(i).DayOn, "dd MMMM yyyy")
+                        Dim S As String = "C " & Format(DT(i - 1).DayOff.AddDays(1), "dd MMMM yyyy") & " по " & Format(DT(i).DayOn.AddDays(-1), "dd MMMM yyyy")
                         S &= " нагрузку никто не ведет"
                         MyMessage = MyMessage.Append(S).ToArray()
                     End If
