@@ -78,7 +78,9 @@ Module UsefulModule
             Dim Res() As Integer = {}
             For Each SQL As String In Q
                 Using Command As New NpgsqlCommand(SQL, Connection)
-                    Res = Res.Append(CInt(Command.ExecuteScalar)).ToArray
+                    Dim V As Object = Command.ExecuteScalar
+                    If IsNothing(V) Then Throw New InvalidOperationException("No rows")
+                    Res = Res.Append(CInt(V)).ToArray
                 End Using
             Next
             Connection.Dispose()
@@ -287,11 +289,7 @@ Module UsefulModule
         ' one.
         Dim fncR() As CurDataSet.family_ncRow = CDS.family_nc.Select("CT2 =" & CT2 & " AND " & CurrentDateFilter)
         If fncR.Length > 0 Then
-            If fncR.Length = 1 Then
-                Return New Integer() {fncR(0).NC, fncR(0).NC1, fncR(0).NC2}
-            Else
-                Stop
-            End If
+            Return New Integer() {fncR(0).NC, fncR(0).NC1, fncR(0).NC2}
         End If
         ' Only rows with W = 100 are computed; every other weight yields zeros.
         If FTR.W = 100 Then 'Вариант для полных учеников
@@ -352,13 +350,9 @@ Module UsefulModule
         If IsNothing(FTR) Then Return New Integer() {0, 0, 0}
         Dim fncR() As CurDataSet.family_ncRow = CDS.family_nc.Select("CT2 =" & CT2 & " AND " & CurrentDateFilter(TheDate))
         If fncR.Length > 0 Then
-            If fncR.Length = 1 Then
-                Addr = "family_nc=" & fncR(0).CFN
-                HowItWas = "Назначено пользователем"
-                Return New Integer() {fncR(0).NC, fncR(0).NC1, fncR(0).NC2}
-            Else
-                Stop
-            End If
+            Addr = "family_nc=" & fncR(0).CFN
+            HowItWas = "Назначено пользователем"
+            Return New Integer() {fncR(0).NC, fncR(0).NC1, fncR(0).NC2}
         End If
         If FTR.W = 100 Then 'Вариант для полных учеников
             Dim CGs() As Integer = CDS.Families.Select("CF =" & FTR.CF & " AND IsDeleted =0").Select(Function(X) CType(X, CurDataSet.FamiliesRow)).Select(Function(X) X.CG).ToArray
