@@ -219,8 +219,8 @@ Module XYZ_Cleaner
                                 Case "Int16"
                                     SQ4 = rdr(S).ToString
                                 Case "DBNull"
-                                    ' A NULL is stored as an empty string, not as NULL.
-                                    SQ4 = "''"
+                                    ' A NULL is stored as NULL.
+                                    SQ4 = "NULL"
                                 Case Else
                                     Stop
                             End Select
