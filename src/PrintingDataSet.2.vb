@@ -79,7 +79,7 @@ Partial Class PrintingDataSet
                                 End If
                             End If
                         Else
-                            Stop
+                            Continue For
                         End If
                     End If
                 Next
