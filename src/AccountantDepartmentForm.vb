@@ -184,7 +184,6 @@ Public Class AccountantDepartmentForm
                     End With
                 Case 3
                     AccountantDepartmentBindingSource.Filter = "Mistake >0 OR Negatives >0"
-                    AccountantDepartmentBindingSource.Filter = "Mistake >0 OR Negatives >0"
                     Button1.Enabled = True
                     With Button2
                         .Text = "Игнорировать проблему"
