@@ -42,13 +42,14 @@ Partial Public Class CurriculaForm
                     CurCell.Style.SelectionBackColor = X2(1)
                 Else
                     Dim PossibleStudentsCF As Integer() = CurTeacherCFList.Intersect(FamiliesColumns(Array.IndexOf(SchoolGroupsColumns, CG_Name))).ToArray
-                    If PossibleStudentsCF.Length = 1 Then
+                    ' No family for the load in this column, or several, counts as missing too.
+                    Dim AllInTime As Boolean = PossibleStudentsCF.Length = 1
+                    If AllInTime Then
                         ' Unlike the teacher check, rows with W = 100 are left out, so those
                         ' timesheets need no student record.
                         Dim CT2List = CurDataSet.FamilyTimesheet.Select("CF =" & PossibleStudentsCF(0) &
                                                                    " AND CP =" & curCP & " AND IsDeleted =0" &
                                                                    " AND W <>100").Select(Function(X) CType(X, CurDataSet.FamilyTimesheetRow)).Select(Function(X) X.CT2).ToArray
-                        Dim AllInTime As Boolean = True
                         For Each CT2 In CT2List
                             ' Each timesheet must match exactly one family_nc row for the current
                             ' date filter. Zero rows or several rows both count as missing. An
@@ -58,21 +59,13 @@ Partial Public Class CurriculaForm
                                 Exit For
                             End If
                         Next
-                        If AllInTime Then
-                            CurCell.Style.BackColor = X2(0)
-                            CurCell.Style.SelectionBackColor = X2(1)
-                        Else
-                            ' A missing record is shown only when this flag is set. Otherwise the
-                            ' cell looks the same as a valid one.
-                            If ShowNoStudentTimeSheet Then
-                                CurCell.Style.BackColor = X1(0)
-                                CurCell.Style.SelectionBackColor = X1(1)
-                            Else
-                                CurCell.Style.BackColor = X2(0)
-                                CurCell.Style.SelectionBackColor = X2(1)
-                            End If
-                        End If
+                    End If
+                    If AllInTime Then
+                        CurCell.Style.BackColor = X2(0)
+                        CurCell.Style.SelectionBackColor = X2(1)
                     Else
+                        ' A missing record is shown only when this flag is set. Otherwise the
+                        ' cell looks the same as a valid one.
                         If ShowNoStudentTimeSheet Then
                             CurCell.Style.BackColor = X1(0)
                             CurCell.Style.SelectionBackColor = X1(1)
@@ -147,31 +140,24 @@ Partial Public Class CurriculaForm
                     CurCell.Style.SelectionBackColor = X2(1)
                 Else
                     Dim PossibleStudentsCF As Integer() = CurTeacherCFList.Intersect(FamiliesColumns(Array.IndexOf(SchoolGroupsColumns, CG_Name))).ToArray
-                    If PossibleStudentsCF.Length = 1 Then
+                    ' No family for the load in this column, or several, counts as missing too.
+                    Dim AllInTime As Boolean = PossibleStudentsCF.Length = 1
+                    If AllInTime Then
                         ' All live timesheets of the family for this load are checked here, with
                         ' no W filter. Each one needs exactly one family_ct1 row for the current
                         ' date filter.
                         Dim CT2List = CurDataSet.FamilyTimesheet.Select("CF =" & PossibleStudentsCF(0) &
                                                                    " AND CP =" & curCP & " AND IsDeleted =0").Select(Function(X) CType(X, CurDataSet.FamilyTimesheetRow)).Select(Function(X) X.CT2).ToArray
-                        Dim AllInTime As Boolean = True
                         For Each CT2 In CT2List
                             If CurDataSet.family_ct1.Select("CT2 =" & CT2 & " AND " & CurrentDateFilter).Length <> 1 Then
                                 AllInTime = False
                                 Exit For
                             End If
                         Next
-                        If AllInTime Then
-                            CurCell.Style.BackColor = X2(0)
-                            CurCell.Style.SelectionBackColor = X2(1)
-                        Else
-                            If ShowNoTeacherTimesheet Then
-                                CurCell.Style.BackColor = X1(0)
-                                CurCell.Style.SelectionBackColor = X1(1)
-                            Else
-                                CurCell.Style.BackColor = X2(0)
-                                CurCell.Style.SelectionBackColor = X2(1)
-                            End If
-                        End If
+                    End If
+                    If AllInTime Then
+                        CurCell.Style.BackColor = X2(0)
+                        CurCell.Style.SelectionBackColor = X2(1)
                     Else
                         If ShowNoTeacherTimesheet Then
                             CurCell.Style.BackColor = X1(0)
